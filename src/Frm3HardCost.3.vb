@@ -1,0 +1,374 @@
+Imports System.Data.SqlServerCe
+Partial Public Class Frm3HardCost
+    Inherits Form
+
+    ''' <summary>
+    ''' Recomputes every section from the current text boxes and hands the grand total to
+    ''' MainForm.HardCostTotal. It can be called any number of times, because each section assigns
+    ''' its total rather than adding to it.
+    ''' </summary>
+    Public Sub CalculateHardCost()
+        DemoCalc()
+        ExcavationCalc()
+        FoundationCalc()
+        RoofCalc()
+        MechanicalsCalc()
+        InsulationCalc()
+        TrimCalc()
+        FloorFinishCalc()
+        ServiceCalc()
+        ' The sum reads the section fields filled in by the calls above, so every call must run
+        ' before this line. Moving the line up would pass on totals from the previous run.
+        MainForm.HardCostTotal = tDemo + tExcavation + tFoundationFrame + tRoofSiding + tMechanicals + tInsulationSheetrock + _
+            tTrimCabs + tFloorFinishes + tServiceMisc
+
+    End Sub
+
+    ''' <summary>
+    ''' Demolition section. It reads fourteen boxes, stores the sum in tDemo and shows it as
+    ''' currency.
+    ''' </summary>
+    Private Sub DemoCalc()
+        Dim DAuxilaryBuildSingle As Single
+        Dim DCabsSingle As Single
+        Dim DCeramicSingle As Single
+        Dim DDumsterSingle As Single
+        Dim DEleSingle As Single
+        Dim DFlooringSingle As Single
+        Dim DFoundationSingle As Single
+        Dim DFramingSingle As Single
+        Dim DLandscapeSingle As Single
+        Dim DMiscLaborSingle As Single
+        Dim DPlumbLinesSingle As Single
+
+        Dim DRemoveEleSingle As Single
+        Dim DRemoveGasSingle As Single
+        Dim DSheetrockSingle As Single
+
+
+        ' Blank or non-numeric text counts as zero instead of raising an error. IsNumeric uses the
+        ' current culture, so entries such as "1,200" or "$1,200" are accepted. Negative amounts
+        ' also pass and lower the total.
+        If Not IsNumeric(TxtDEle.Text) Then DEleSingle = 0 Else DEleSingle = TxtDEle.Text
+        If Not IsNumeric(TxtDRemoveEle.Text) Then DRemoveEleSingle = 0 Else DRemoveEleSingle = TxtDRemoveEle.Text
+        If Not IsNumeric(TxtDRemoveGas.Text) Then DRemoveGasSingle = 0 Else DRemoveGasSingle = TxtDRemoveGas.Text
+        If Not IsNumeric(TxtDPlumbLines.Text) Then DPlumbLinesSingle = 0 Else DPlumbLinesSingle = TxtDPlumbLines.Text
+        If Not IsNumeric(TxtDCabs.Text) Then DCabsSingle = 0 Else DCabsSingle = TxtDCabs.Text
+        If Not IsNumeric(TxtDFlooring.Text) Then DFlooringSingle = 0 Else DFlooringSingle = TxtDFlooring.Text
+        If Not IsNumeric(TxtDCeramic.Text) Then DCeramicSingle = 0 Else DCeramicSingle = TxtDCeramic.Text
+        If Not IsNumeric(TxtDSheetrock.Text) Then DSheetrockSingle = 0 Else DSheetrockSingle = TxtDSheetrock.Text
+        If Not IsNumeric(TxtDFraming.Text) Then DFramingSingle = 0 Else DFramingSingle = TxtDFraming.Text
+        If Not IsNumeric(TxtDFoundation.Text) Then DFoundationSingle = 0 Else DFoundationSingle = TxtDFoundation.Text
+        ' TxtDLandscape is a demolition item. It is a separate box from TxtLandscapeRepairs in the
+        ' excavation section, so the two amounts add up rather than overlap.
+        If Not IsNumeric(TxtDLandscape.Text) Then DLandscapeSingle = 0 Else DLandscapeSingle = TxtDLandscape.Text
+        If Not IsNumeric(TxtDAuxilaryBuild.Text) Then DAuxilaryBuildSingle = 0 Else DAuxilaryBuildSingle = TxtDAuxilaryBuild.Text
+        If Not IsNumeric(TxtDDumster.Text) Then DDumsterSingle = 0 Else DDumsterSingle = TxtDDumster.Text
+        If Not IsNumeric(TxtDMiscLabor.Text) Then DMiscLaborSingle = 0 Else DMiscLaborSingle = TxtDMiscLabor.Text
+
+
+        ' Single keeps about seven significant digits. For example, 1234567.89 is stored as
+        ' 1234567.875, so large sections can be off by a few cents.
+        tDemo = DEleSingle + DRemoveEleSingle + DRemoveGasSingle + DPlumbLinesSingle + DCabsSingle + DFlooringSingle + DCeramicSingle + _
+            DSheetrockSingle + DFramingSingle + DFoundationSingle + DLandscapeSingle + DAuxilaryBuildSingle + DDumsterSingle + DMiscLaborSingle
+
+        ' The "Currency" format follows the current culture. Under en-US, 1500 shows as
+        ' "$1,500.00".
+        TxtTotalDemo.Text = Format(tDemo, "Currency")
+
+    End Sub
+
+    ''' <summary>
+    ''' Excavation and landscaping section. Both groups go into the single tExcavation subtotal.
+    ''' </summary>
+    Private Sub ExcavationCalc()
+        Dim EBackFillSingle As Single
+        Dim EDriveReplaceSingle As Single
+        Dim EEleTrenchSingle As Single
+        Dim EExpandSepticSingle As Single
+        Dim EExcavationSingle As Single
+        Dim EEtreeSingle As Single
+        Dim EFootingDrainSingle As Single
+        Dim EGasTrenchSingle As Single
+        Dim ELandscapeSingle As Single
+        Dim ERemoveOilTankSingle As Single
+        Dim EReplaceSepticSingle As Single
+        Dim EReplaceWaterMainSingle As Single
+        Dim ESlabFillSingle As Single
+        Dim ESonotubesSingle As Single
+        Dim EWaterProofSingle As Single
+        Dim EWaterTrenchSingle As Single
+        Dim EPlantingsSingle As Single
+        Dim EPaversSingle As Single
+        Dim EWallsSingle As Single
+        Dim EFeaturesSingle As Single
+
+
+        If Not IsNumeric(TxtEtree.Text) Then EEtreeSingle = 0 Else EEtreeSingle = TxtEtree.Text
+        If Not IsNumeric(TxtEExcavation.Text) Then EExcavationSingle = 0 Else EExcavationSingle = TxtEExcavation.Text
+        If Not IsNumeric(TxtESlabFill.Text) Then ESlabFillSingle = 0 Else ESlabFillSingle = TxtESlabFill.Text
+        If Not IsNumeric(TxtEBackFill.Text) Then EBackFillSingle = 0 Else EBackFillSingle = TxtEBackFill.Text
+        If Not IsNumeric(TxtEFootingDrain.Text) Then EFootingDrainSingle = 0 Else EFootingDrainSingle = TxtEFootingDrain.Text
+        If Not IsNumeric(TxtEWaterProof.Text) Then EWaterProofSingle = 0 Else EWaterProofSingle = TxtEWaterProof.Text
+        If Not IsNumeric(TxtESonotubes.Text) Then ESonotubesSingle = 0 Else ESonotubesSingle = TxtESonotubes.Text
+        If Not IsNumeric(TxtERemoveOilTank.Text) Then ERemoveOilTankSingle = 0 Else ERemoveOilTankSingle = TxtERemoveOilTank.Text
+        If Not IsNumeric(TxtEEleTrench.Text) Then EEleTrenchSingle = 0 Else EEleTrenchSingle = TxtEEleTrench.Text
+        If Not IsNumeric(TxtEWaterTrench.Text) Then EWaterTrenchSingle = 0 Else EWaterTrenchSingle = TxtEWaterTrench.Text
+        If Not IsNumeric(TxtEGasTrench.Text) Then EGasTrenchSingle = 0 Else EGasTrenchSingle = TxtEGasTrench.Text
+        If Not IsNumeric(TxtEExpandSeptic.Text) Then EExpandSepticSingle = 0 Else EExpandSepticSingle = TxtEExpandSeptic.Text
+        If Not IsNumeric(TxtEDriveReplace.Text) Then EDriveReplaceSingle = 0 Else EDriveReplaceSingle = TxtEDriveReplace.Text
+        If Not IsNumeric(TxtEReplaceWaterMain.Text) Then EReplaceWaterMainSingle = 0 Else EReplaceWaterMainSingle = TxtEReplaceWaterMain.Text
+        If Not IsNumeric(TxtEReplaceSeptic.Text) Then EReplaceSepticSingle = 0 Else EReplaceSepticSingle = TxtEReplaceSeptic.Text
+        ' The landscaping boxes (TxtLandscapeRepairs and the TxtL fields) have no subtotal of
+        ' their own here. They appear only inside the excavation total.
+        If Not IsNumeric(TxtLandscapeRepairs.Text) Then ELandscapeSingle = 0 Else ELandscapeSingle = TxtLandscapeRepairs.Text
+        If Not IsNumeric(TxtLPlantings.Text) Then EPlantingsSingle = 0 Else EPlantingsSingle = TxtLPlantings.Text
+        If Not IsNumeric(TxtLPavers.Text) Then EPaversSingle = 0 Else EPaversSingle = TxtLPavers.Text
+        If Not IsNumeric(TxtLWalls.Text) Then EWallsSingle = 0 Else EWallsSingle = TxtLWalls.Text
+        If Not IsNumeric(TxtLFeatures.Text) Then EFeaturesSingle = 0 Else EFeaturesSingle = TxtLFeatures.Text
+
+        ' There are twenty terms here. A box added to the form counts toward the total only if it
+        ' is parsed above and added to this sum.
+        tExcavation = EEtreeSingle + EExcavationSingle + ESlabFillSingle + EBackFillSingle + EFootingDrainSingle + EWaterProofSingle + _
+            ESonotubesSingle + ERemoveOilTankSingle + EEleTrenchSingle + EWaterTrenchSingle + EGasTrenchSingle + EExpandSepticSingle + _
+            EDriveReplaceSingle + EReplaceWaterMainSingle + EReplaceSepticSingle + ELandscapeSingle + EPlantingsSingle + EPaversSingle + EWallsSingle + _
+            EFeaturesSingle
+
+
+        ' The subtotal shown matches tExcavation exactly. The grand total reuses this field and
+        ' does not re-read the text box.
+        TxtTotalExcavation.Text = Format(tExcavation, "Currency")
+
+    End Sub
+
+    ''' <summary>
+    ''' Foundation and framing section, which also covers decks, stairs, windows and doors. The
+    ''' result goes to tFoundationFrame.
+    ''' </summary>
+    Private Sub FoundationCalc()
+        Dim FCapExistSlabSingle As Single
+        Dim FExistStoopRepairSingle As Single
+
+        Dim FrFramingLaborSingle As Single
+        Dim FrDeckLaborSingle As Single
+        Dim FrNewFootingSingle As Single
+
+        Dim FrFramingMaterialSingle As Single
+        Dim FrNewWallsSingle As Single
+
+        Dim FrNewStoopSingle As Single
+        Dim FrNewSonotubeSingle As Single
+
+        Dim FrNewToothSingle As Single
+        Dim FrNewWindowsSingle As Single
+
+        Dim FrNewSlabSingle As Single
+        Dim FrGarageDoorsSingle As Single
+
+        Dim FDeckMaterialSingle As Single
+        Dim FReplaceIntStairsSingle As Single
+        Dim FReplacementWindowsSingle As Single
+        Dim FExtDoorsSingle As Single
+
+        Dim FTrussesSingle As Single
+        Dim FSteelBeamSingle As Single
+        Dim FMiscLumberSingle As Single
+
+        Dim FCutOpeningSingle As Single
+        Dim FExistFootingSingle As Single
+        Dim FExistWallsSingle As Single
+        Dim FExistWalls2Single As Single
+        Dim FWaterProofSingle As Single
+        Dim FSumpPumpSingle As Single
+
+
+        ' Parsing is grouped by existing work, then new foundation work, then framing and lumber,
+        ' then openings. Every variable declared above is set here before the sum.
+        If Not IsNumeric(TxtFexistFooting.Text) Then FExistFootingSingle = 0 Else FExistFootingSingle = TxtFexistFooting.Text
+        If Not IsNumeric(TxtFExistWalls.Text) Then FExistWallsSingle = 0 Else FExistWallsSingle = TxtFExistWalls.Text
+        If Not IsNumeric(TxtFExistWalls.Text) Then FExistWalls2Single = 0 Else FExistWalls2Single = TxtFExistWalls.Text
+        If Not IsNumeric(TxtFCapExistSlab.Text) Then FCapExistSlabSingle = 0 Else FCapExistSlabSingle = TxtFCapExistSlab.Text
+        If Not IsNumeric(TxtFWaterProof.Text) Then FWaterProofSingle = 0 Else FWaterProofSingle = TxtFWaterProof.Text
+        If Not IsNumeric(TxtFSumpPump.Text) Then FSumpPumpSingle = 0 Else FSumpPumpSingle = TxtFSumpPump.Text
+
+        If Not IsNumeric(TxtFCutOpening.Text) Then FCutOpeningSingle = 0 Else FCutOpeningSingle = TxtFCutOpening.Text
+        If Not IsNumeric(TxtFExistStoopRepair.Text) Then FExistStoopRepairSingle = 0 Else FExistStoopRepairSingle = TxtFExistStoopRepair.Text
+        If Not IsNumeric(TxtNewFooting.Text) Then FrNewFootingSingle = 0 Else FrNewFootingSingle = TxtNewFooting.Text
+        If Not IsNumeric(TxtNewWalls.Text) Then FrNewWallsSingle = 0 Else FrNewWallsSingle = TxtNewWalls.Text
+
+        If Not IsNumeric(TxtNewSlab.Text) Then FrNewSlabSingle = 0 Else FrNewSlabSingle = TxtNewSlab.Text
+        If Not IsNumeric(TxtNewStoop.Text) Then FrNewStoopSingle = 0 Else FrNewStoopSingle = TxtNewStoop.Text
+        If Not IsNumeric(TxtNewSonotube.Text) Then FrNewSonotubeSingle = 0 Else FrNewSonotubeSingle = TxtNewSonotube.Text
+        If Not IsNumeric(TxtNewTooth.Text) Then FrNewToothSingle = 0 Else FrNewToothSingle = TxtNewTooth.Text
+        If Not IsNumeric(TxtFramingLabor.Text) Then FrFramingLaborSingle = 0 Else FrFramingLaborSingle = TxtFramingLabor.Text
+        If Not IsNumeric(TxtFramingLabor.Text) Then FrFramingMaterialSingle = 0 Else FrFramingMaterialSingle = TxtFramingLabor.Text
+        If Not IsNumeric(TxtTrusses.Text) Then FTrussesSingle = 0 Else FTrussesSingle = TxtTrusses.Text
+        If Not IsNumeric(TxtSteelBeam.Text) Then FSteelBeamSingle = 0 Else FSteelBeamSingle = TxtSteelBeam.Text
+        If Not IsNumeric(TxtMiscLumber.Text) Then FMiscLumberSingle = 0 Else FMiscLumberSingle = TxtMiscLumber.Text
+        If Not IsNumeric(TxtDeckLabor.Text) Then FrDeckLaborSingle = 0 Else FrDeckLaborSingle = TxtDeckLabor.Text
+
+        If Not IsNumeric(TxtDeckLumber.Text) Then FDeckMaterialSingle = 0 Else FDeckMaterialSingle = TxtDeckLumber.Text
+        If Not IsNumeric(TxtReplaceIntStairs.Text) Then FReplaceIntStairsSingle = 0 Else FReplaceIntStairsSingle = TxtReplaceIntStairs.Text
+        If Not IsNumeric(TxtReplacementWindows.Text) Then FReplacementWindowsSingle = 0 Else FReplacementWindowsSingle = TxtReplacementWindows.Text
+        If Not IsNumeric(TxtNewWindows.Text) Then FrNewWindowsSingle = 0 Else FrNewWindowsSingle = TxtNewWindows.Text
+        If Not IsNumeric(TxtExtDoors.Text) Then FExtDoorsSingle = 0 Else FExtDoorsSingle = TxtExtDoors.Text
+        If Not IsNumeric(TxtGarageDoors.Text) Then FrGarageDoorsSingle = 0 Else FrGarageDoorsSingle = TxtGarageDoors.Text
+
+
+        ' The sum has twenty-six terms. Leaving one out of this expression drops that input from
+        ' the estimate without any error.
+        tFoundationFrame = FExistFootingSingle + FExistWallsSingle + FExistWalls2Single + FCapExistSlabSingle + FWaterProofSingle + _
+            FSumpPumpSingle + FCutOpeningSingle + FExistStoopRepairSingle + FrNewFootingSingle + FrNewWallsSingle + FrNewSlabSingle + _
+            FrNewStoopSingle + FrNewSonotubeSingle + FrNewToothSingle + FrFramingLaborSingle + FrFramingMaterialSingle + FTrussesSingle + _
+            FSteelBeamSingle + FMiscLumberSingle + FrDeckLaborSingle + FDeckMaterialSingle + FReplaceIntStairsSingle + FReplacementWindowsSingle + _
+            FrNewWindowsSingle + FExtDoorsSingle + FrGarageDoorsSingle
+
+        TxtTotalFoundation.Text = Format(tFoundationFrame, "Currency")
+
+    End Sub
+
+    ''' <summary>
+    ''' Roof and siding section. The result goes to tRoofSiding.
+    ''' </summary>
+    Private Sub RoofCalc()
+        Dim RMainRoofMaterialSingle As Single
+        Dim RMainRoofLaborSingle As Single
+        Dim RRemoveOldRoofSingle As Single
+        Dim RRemoveOldGutterSingle As Single
+        Dim RRoofDeckRepairsSingle As Single
+
+        Dim RNewGutterSingle As Single
+        Dim SSidingMaterialSingle As Single
+        Dim SSidingLaborSingle As Single
+        Dim SRemoveOldSidingSingle As Single
+        Dim SReplaceExistShutters As Single
+
+        Dim SUnderInsulationSingle As Single
+
+
+        ' Roof items are parsed first and siding items second. Both groups feed the same total.
+        If Not IsNumeric(TxtRoofMaterial.Text) Then RMainRoofMaterialSingle = 0 Else RMainRoofMaterialSingle = TxtRoofMaterial.Text
+        If Not IsNumeric(TxtRoofLabor.Text) Then RMainRoofLaborSingle = 0 Else RMainRoofLaborSingle = TxtRoofLabor.Text
+        If Not IsNumeric(TxtRemoveOldRoof.Text) Then RRemoveOldRoofSingle = 0 Else RRemoveOldRoofSingle = TxtRemoveOldRoof.Text
+        If Not IsNumeric(TxtRemoveOldGutter.Text) Then RRemoveOldGutterSingle = 0 Else RRemoveOldGutterSingle = TxtRemoveOldGutter.Text
+        If Not IsNumeric(TxtRoofDeckRepairs.Text) Then RRoofDeckRepairsSingle = 0 Else RRoofDeckRepairsSingle = TxtRoofDeckRepairs.Text
+        If Not IsNumeric(TxtNewGutter.Text) Then RNewGutterSingle = 0 Else RNewGutterSingle = TxtNewGutter.Text
+
+        If Not IsNumeric(TxtSidingMaterial.Text) Then SSidingMaterialSingle = 0 Else SSidingMaterialSingle = TxtSidingMaterial.Text
+        If Not IsNumeric(TxtSidingLabor.Text) Then SSidingLaborSingle = 0 Else SSidingLaborSingle = TxtSidingLabor.Text
+        If Not IsNumeric(TxtRemoveOldSiding.Text) Then SRemoveOldSidingSingle = 0 Else SRemoveOldSidingSingle = TxtRemoveOldSiding.Text
+        If Not IsNumeric(TxtReplaceExistShutters.Text) Then SReplaceExistShutters = 0 Else SReplaceExistShutters = TxtReplaceExistShutters.Text
+        ' Under-siding insulation is counted here in roof and siding. It is not part of the
+        ' insulation and sheetrock section.
+        If Not IsNumeric(TxtUnderInsulation.Text) Then SUnderInsulationSingle = 0 Else SUnderInsulationSingle = TxtUnderInsulation.Text
+
+        ' The terms follow the roof and then siding grouping. Their order does not change the sum
+        ' in any meaningful way.
+        tRoofSiding = RMainRoofMaterialSingle + RMainRoofLaborSingle + RRemoveOldRoofSingle + _
+            RRoofDeckRepairsSingle + RRemoveOldGutterSingle + RNewGutterSingle + _
+            SSidingMaterialSingle + SSidingLaborSingle + SRemoveOldSidingSingle + _
+            SReplaceExistShutters + SUnderInsulationSingle
+
+        ' The displayed value is rounded for display only. tRoofSiding keeps the unrounded Single
+        ' that goes into the grand total.
+        TxtTotalRoof.Text = Format(tRoofSiding, "Currency")
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Mechanicals section, covering plumbing, well, HVAC, heating, chimney and electrical. The
+    ''' result goes to tMechanicals.
+    ''' </summary>
+    Private Sub MechanicalsCalc()
+        Dim AACchaseSingle As Single
+        Dim AACcompleteSingle As Single
+        Dim AACroughSingle As Single
+
+        Dim BaseBoardReplaceSingle As Single
+        Dim ChimneyLinerSingle As Single
+        Dim EleFloorHeatSingle As Single
+        Dim ElePanelReplaceSingle As Single
+        Dim EleServiceReplaceSingle As Single
+
+        Dim FixturesSingle As Single
+        Dim FurnaceReplaceSingle As Single
+        Dim FurnaceRepairSingle As Single
+        Dim WaterMeterSingle As Single
+        Dim ReplaceDamagedPipesSingle As Single
+
+        Dim ReplaceDamagedWasteSingle As Single
+        Dim WellPumpSingle As Single
+        Dim WellTankSingle As Single
+        Dim ChimneyReplaceSingle As Single
+        Dim ReplaceGasSingle As Single
+        Dim NewHeatLinesSingle As Single
+        Dim ReplaceWiringSingle As Single
+
+        If Not IsNumeric(TxtWaterMeter.Text) Then WaterMeterSingle = 0 Else WaterMeterSingle = TxtWaterMeter.Text
+        If Not IsNumeric(TxtFixtures.Text) Then FixturesSingle = 0 Else FixturesSingle = TxtFixtures.Text
+        If Not IsNumeric(TxtWellPump.Text) Then WellPumpSingle = 0 Else WellPumpSingle = TxtWellPump.Text
+        If Not IsNumeric(TxtWellTank.Text) Then WellTankSingle = 0 Else WellTankSingle = TxtWellTank.Text
+        If Not IsNumeric(TxtReplaceDamagedPipes.Text) Then ReplaceDamagedPipesSingle = 0 Else ReplaceDamagedPipesSingle = TxtReplaceDamagedPipes.Text
+        ' TxtReplaceDamagesWaste is the name of the form control. It feeds
+        ' ReplaceDamagedWasteSingle despite the different spelling.
+        If Not IsNumeric(TxtReplaceDamagesWaste.Text) Then ReplaceDamagedWasteSingle = 0 Else ReplaceDamagedWasteSingle = TxtReplaceDamagesWaste.Text
+        If Not IsNumeric(TxtReplaceGas.Text) Then ReplaceGasSingle = 0 Else ReplaceGasSingle = TxtReplaceGas.Text
+        If Not IsNumeric(TxtACrough.Text) Then AACroughSingle = 0 Else AACroughSingle = TxtACrough.Text
+        If Not IsNumeric(TxtACcomplete.Text) Then AACcompleteSingle = 0 Else AACcompleteSingle = TxtACcomplete.Text
+        If Not IsNumeric(TxtACChase.Text) Then AACchaseSingle = 0 Else AACchaseSingle = TxtACChase.Text
+        If Not IsNumeric(TxtFurnaceReplace.Text) Then FurnaceReplaceSingle = 0 Else FurnaceReplaceSingle = TxtFurnaceReplace.Text
+        If Not IsNumeric(TxtFurnaceRepair.Text) Then FurnaceRepairSingle = 0 Else FurnaceRepairSingle = TxtFurnaceRepair.Text
+        If Not IsNumeric(TxtBaseBoardReplace.Text) Then BaseBoardReplaceSingle = 0 Else BaseBoardReplaceSingle = TxtBaseBoardReplace.Text
+        If Not IsNumeric(TxtNewHeatLines.Text) Then NewHeatLinesSingle = 0 Else NewHeatLinesSingle = TxtNewHeatLines.Text
+        If Not IsNumeric(TxtChimneyLiner.Text) Then ChimneyLinerSingle = 0 Else ChimneyLinerSingle = TxtChimneyLiner.Text
+        If Not IsNumeric(TxtChimneyReplace.Text) Then ChimneyReplaceSingle = 0 Else ChimneyReplaceSingle = TxtChimneyReplace.Text
+        If Not IsNumeric(TxtEleServiceReplace.Text) Then EleServiceReplaceSingle = 0 Else EleServiceReplaceSingle = TxtEleServiceReplace.Text
+        If Not IsNumeric(TxtElePanelReplace.Text) Then ElePanelReplaceSingle = 0 Else ElePanelReplaceSingle = TxtElePanelReplace.Text
+        If Not IsNumeric(TxtRemoveReplaceWiring.Text) Then ReplaceWiringSingle = 0 Else ReplaceWiringSingle = TxtRemoveReplaceWiring.Text
+        If Not IsNumeric(TxtEleFloorHeat.Text) Then EleFloorHeatSingle = 0 Else EleFloorHeatSingle = TxtEleFloorHeat.Text
+
+        ' This line holds all twenty mechanical inputs. Adding a new field means adding it here as
+        ' well as parsing it above.
+        tMechanicals = WaterMeterSingle + FixturesSingle + WellPumpSingle + WellTankSingle + ReplaceDamagedPipesSingle + ReplaceDamagedWasteSingle + ReplaceGasSingle + AACroughSingle + AACcompleteSingle + AACchaseSingle + FurnaceReplaceSingle + FurnaceRepairSingle + BaseBoardReplaceSingle + NewHeatLinesSingle + ChimneyLinerSingle + ChimneyReplaceSingle + EleServiceReplaceSingle + ElePanelReplaceSingle + ReplaceWiringSingle + EleFloorHeatSingle
+
+        TxtTotalMechanicals.Text = Format(tMechanicals, "Currency")
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Insulation and sheetrock section. The result goes to tInsulationSheetrock.
+    ''' </summary>
+    Private Sub InsulationCalc()
+        Dim IFireCaulkSingle As Single
+        Dim IInsulationLaborSingle As Single
+
+        Dim IInsulationFiberglassSingle As Single
+        Dim IInsulationFoamSingle As Single
+
+        Dim SSheetrockLabSingle As Single
+        Dim SSheetrockMatSingle As Single
+        Dim STapeNspackelSingle As Single
+
+        If Not IsNumeric(TxtInsulationLabor.Text) Then IInsulationLaborSingle = 0 Else IInsulationLaborSingle = TxtInsulationLabor.Text
+        If Not IsNumeric(TxtInsulationFiberglass.Text) Then IInsulationFiberglassSingle = 0 Else IInsulationFiberglassSingle = TxtInsulationFiberglass.Text
+        If Not IsNumeric(TxtInsulationFoam.Text) Then IInsulationFoamSingle = 0 Else IInsulationFoamSingle = TxtInsulationFoam.Text
+        If Not IsNumeric(TxtFireCaulk.Text) Then IFireCaulkSingle = 0 Else IFireCaulkSingle = TxtFireCaulk.Text
+        If Not IsNumeric(TxtSheetrockMat.Text) Then SSheetrockMatSingle = 0 Else SSheetrockMatSingle = TxtSheetrockMat.Text
+        If Not IsNumeric(TxtSheetrockLab.Text) Then SSheetrockLabSingle = 0 Else SSheetrockLabSingle = TxtSheetrockLab.Text
+        If Not IsNumeric(TxtTapeNspackel.Text) Then STapeNspackelSingle = 0 Else STapeNspackelSingle = TxtTapeNspackel.Text
+
+        ' There are seven terms: four insulation items followed by three sheetrock items. All
+        ' seven default to zero when their box is blank.
+        tInsulationSheetrock = IInsulationLaborSingle + IInsulationFiberglassSingle + IInsulationFoamSingle + IFireCaulkSingle _
+        + SSheetrockMatSingle + SSheetrockLabSingle + STapeNspackelSingle
+
+        ' This is the last section shown on this form. Its total also reaches HardCostTotal
+        ' through CalculateHardCost and is not stored anywhere else here.
+        TxtTotalInsulation.Text = Format(tInsulationSheetrock, "Currency")
+
+
+    End Sub
+
+End Class

@@ -1,0 +1,63 @@
+''' <summary>
+''' The main window as the start makes it (My.Forms' Frm0Main), and the screens it opens.
+''' </summary>
+<TestFixture>
+Public Class StartTests
+    Private Main As Frm0Main
+
+    <SetUp>
+    Public Sub ShowMainWindow()
+        Main = Global.Renovation12.My.MyProject.Forms.Frm0Main
+        Main.Show()
+        Application.DoEvents()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseMainWindow()
+        Main.Close()
+        Application.DoEvents()
+    End Sub
+
+    <Test>
+    Public Sub LoadSetsMainForm()
+        Assert.AreSame(Main, MainForm)
+    End Sub
+
+    <Test>
+    Public Sub HelpShowsTheHelpText()
+        Main.BtnHelp.PerformClick()
+        Assert.IsTrue(FormHelp.Visible)
+        StringAssert.Contains("Save Project", FormHelp.RTXThelp.Text)
+        FormHelp.Close()
+    End Sub
+
+    <Test>
+    Public Sub AboutShowsTheVersion()
+        Main.BtnAbout.PerformClick()
+        Application.DoEvents()
+        Assert.AreEqual("Renovation 12", FormAbout.ApplicationTitle.Text)
+        Assert.AreEqual("Version 1.0.0.0", FormAbout.Version.Text)
+        FormAbout.OKButton.PerformClick()
+    End Sub
+
+    <Test>
+    Public Sub CostScreensKeepWhatWasTypedWhenClosed()
+        Main.BtnSoftCost.PerformClick()
+        Assert.IsTrue(FormSoftCost.Visible)
+        FormSoftCost.TxtLegal.Text = "1500"
+        FormSoftCost.Close()
+        Application.DoEvents()
+        Main.BtnSoftCost.PerformClick()
+        Assert.IsTrue(FormSoftCost.Visible)
+        Assert.AreEqual("1500", FormSoftCost.TxtLegal.Text)
+
+        Main.BtnHardCost.PerformClick()
+        Assert.IsTrue(FormHardCost.Visible)
+        FormHardCost.TxtDEle.Text = "250"
+        FormHardCost.Close()
+        Application.DoEvents()
+        Main.BtnHardCost.PerformClick()
+        Assert.IsTrue(FormHardCost.Visible)
+        Assert.AreEqual("250", FormHardCost.TxtDEle.Text)
+    End Sub
+End Class

@@ -23,6 +23,12 @@ Partial Class Frm0Main
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.DataSet1 = New Renovation12.DataSet1()
+        Me.CustNameTableAdapter = New Renovation12.DataSet1TableAdapters.CustNameTableAdapter()
+        Me.CustInfoTableAdapter = New Renovation12.DataSet1TableAdapters.CustInfoTableAdapter()
+        Me.SoftCostTblTableAdapter = New Renovation12.DataSet1TableAdapters.SoftCostTblTableAdapter()
+        Me.HardCostTableAdapter = New Renovation12.DataSet1TableAdapters.HardCostTableAdapter()
+        Me.HardCostTwoTableAdapter = New Renovation12.DataSet1TableAdapters.HardCostTwoTableAdapter()
         Me.LblCustName = New System.Windows.Forms.Label()
         Me.LblCustProject = New System.Windows.Forms.Label()
         Me.LblPurchasePrice = New System.Windows.Forms.Label()
@@ -49,7 +55,32 @@ Partial Class Frm0Main
         Me.BtnClear = New System.Windows.Forms.Button()
         Me.BtnHelp = New System.Windows.Forms.Button()
         Me.BtnAbout = New System.Windows.Forms.Button()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'DataSet1
+        '
+        Me.DataSet1.DataSetName = "DataSet1"
+        '
+        'CustNameTableAdapter
+        '
+        Me.CustNameTableAdapter.ClearBeforeFill = True
+        '
+        'CustInfoTableAdapter
+        '
+        Me.CustInfoTableAdapter.ClearBeforeFill = True
+        '
+        'SoftCostTblTableAdapter
+        '
+        Me.SoftCostTblTableAdapter.ClearBeforeFill = True
+        '
+        'HardCostTableAdapter
+        '
+        Me.HardCostTableAdapter.ClearBeforeFill = True
+        '
+        'HardCostTwoTableAdapter
+        '
+        Me.HardCostTwoTableAdapter.ClearBeforeFill = True
         '
         'LblCustName
         '
@@ -301,6 +332,7 @@ Partial Class Frm0Main
         Me.Name = "Frm0Main"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Renovation 12"
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -331,4 +363,10 @@ Partial Class Frm0Main
     Friend WithEvents BtnClear As System.Windows.Forms.Button
     Friend WithEvents BtnHelp As System.Windows.Forms.Button
     Friend WithEvents BtnAbout As System.Windows.Forms.Button
+    Friend WithEvents DataSet1 As Renovation12.DataSet1
+    Friend WithEvents CustNameTableAdapter As Renovation12.DataSet1TableAdapters.CustNameTableAdapter
+    Friend WithEvents CustInfoTableAdapter As Renovation12.DataSet1TableAdapters.CustInfoTableAdapter
+    Friend WithEvents SoftCostTblTableAdapter As Renovation12.DataSet1TableAdapters.SoftCostTblTableAdapter
+    Friend WithEvents HardCostTableAdapter As Renovation12.DataSet1TableAdapters.HardCostTableAdapter
+    Friend WithEvents HardCostTwoTableAdapter As Renovation12.DataSet1TableAdapters.HardCostTwoTableAdapter
 End Class

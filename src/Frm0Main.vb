@@ -11,6 +11,90 @@ Public Class Frm0Main
         ' These screens hide instead of disposing, so what is typed in them stays.
         FormSoftCost = New Frm1SoftCost
         FormHardCost = New Frm3HardCost
+        FillCustomers()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the customers of CustName; the list is read again each time it drops down.
+    ''' </summary>
+    Private Sub FillCustomers()
+        CustNameTableAdapter.Fill(DataSet1.CustName)
+        CboCustName.Items.Clear()
+        For Each Customer As DataSet1.CustNameRow In DataSet1.CustName
+            CboCustName.Items.Add(Customer.CustomerName)
+        Next
+    End Sub
+
+    Private Sub CboCustName_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboCustName.DropDown
+        FillCustomers()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the chosen customer's projects.
+    ''' </summary>
+    Private Sub CboCustName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboCustName.SelectedIndexChanged
+        CboCustProject.Items.Clear()
+        If CboCustName.SelectedIndex < 0 Then Exit Sub
+        CustInfoTableAdapter.FillByName(DataSet1.CustInfo, CboCustName.Text)
+        For Each Project As DataSet1.CustInfoRow In DataSet1.CustInfo
+            CboCustProject.Items.Add(Project.CustomerJob)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Loads the chosen project's figures into this window.
+    ''' </summary>
+    Private Sub CboCustProject_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboCustProject.SelectedIndexChanged
+        If CboCustProject.SelectedIndex < 0 Then Exit Sub
+        CustInfoTableAdapter.FillByNameJob(DataSet1.CustInfo, CboCustName.Text, CboCustProject.Text)
+        Dim Project As DataSet1.CustInfoRow = DataSet1.CustInfo(0)
+        TxtPurchasePrice.Text = Format(Project.PurchasePrice, "Currency")
+        TxtFinalSalePrice.Text = Format(Project.SalesPrice, "Currency")
+        TxtTotalSoftCost.Text = Format(Project.TotalSoftCost, "Currency")
+        TxtTotalHardCost.Text = Format(Project.TotalHardCost, "Currency")
+        TxtTotalCost.Text = Format(Project.TotalCost, "Currency")
+        TxtNetProfit.Text = Format(Project.NetProfit, "Currency")
+    End Sub
+
+    ''' <summary>
+    ''' Empties the customer and project lists and their text, so that they are read again from
+    ''' the database; the figures stay.
+    ''' </summary>
+    Public Sub Clear()
+        CboCustName.Items.Clear()
+        CboCustName.Text = ""
+        CboCustProject.Items.Clear()
+        CboCustProject.Text = ""
+    End Sub
+
+    Private Sub BtnDeleteProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDeleteProject.Click
+        Dim CustName As String = CboCustName.Text
+        Dim CustProject As String = CboCustProject.Text
+        If MessageBox.Show("Delete the project " & CustProject & " of " & CustName & "?", "Delete Project", MessageBoxButtons.YesNo, _
+                           MessageBoxIcon.Question) = DialogResult.No Then
+            Exit Sub
+        End If
+        CustInfoTableAdapter.DeleteNameJob(CustName, CustProject)
+        SoftCostTblTableAdapter.DeleteNameJob(CustName, CustProject)
+        HardCostTableAdapter.DeleteNameJob(CustName, CustProject)
+        HardCostTwoTableAdapter.DeleteNameJob(CustName, CustProject)
+        Clear()
+        FillCustomers()
+    End Sub
+
+    Private Sub BtnDeleteCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDeleteCustomer.Click
+        Dim CustName As String = CboCustName.Text
+        If MessageBox.Show("Delete the customer " & CustName & " and all its projects?", "Delete Customer", MessageBoxButtons.YesNo, _
+                           MessageBoxIcon.Question) = DialogResult.No Then
+            Exit Sub
+        End If
+        CustNameTableAdapter.DeleteName(CustName)
+        CustInfoTableAdapter.DeleteCustName(CustName)
+        SoftCostTblTableAdapter.DeleteName(CustName)
+        HardCostTableAdapter.DeleteName(CustName)
+        HardCostTwoTableAdapter.DeleteName(CustName)
+        Clear()
+        FillCustomers()
     End Sub
 
     Private Sub BtnSoftCost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSoftCost.Click

@@ -54,6 +54,51 @@ Public Class Frm0Main
         TxtTotalHardCost.Text = Format(Project.TotalHardCost, "Currency")
         TxtTotalCost.Text = Format(Project.TotalCost, "Currency")
         TxtNetProfit.Text = Format(Project.NetProfit, "Currency")
+        FormSoftCost.FillByProject()
+    End Sub
+
+    ''' <summary>
+    ''' A figure box's amount; a blank or non-numeric box counts as 0.
+    ''' </summary>
+    Private Function Amount(ByVal Box As TextBox) As Decimal
+        If IsNumeric(Box.Text) = False Then Return 0
+        Return CDec(Box.Text)
+    End Function
+
+    ''' <summary>
+    ''' Adds up the soft and hard costs; total cost = purchase price + soft total + hard total and
+    ''' net profit = sale price - total cost.
+    ''' </summary>
+    Private Sub BtnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCalculate.Click
+        FormSoftCost.Calculate()
+        TxtTotalSoftCost.Text = Format(SoftCostTotal, "Currency")
+        Dim TotalCost As Decimal = Amount(TxtPurchasePrice) + CDec(SoftCostTotal) + CDec(HardCostTotal)
+        TxtTotalCost.Text = Format(TotalCost, "Currency")
+        TxtNetProfit.Text = Format(Amount(TxtFinalSalePrice) - TotalCost, "Currency")
+    End Sub
+
+    ''' <summary>
+    ''' Writes the chosen project's figures, then its soft costs.
+    ''' </summary>
+    Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
+        CustInfoTableAdapter.UpdateCusInfo(CboCustName.Text, CboCustProject.Text, Date.Today.ToShortDateString, Amount(TxtPurchasePrice), _
+                                           Amount(TxtFinalSalePrice), Amount(TxtTotalSoftCost), Amount(TxtTotalHardCost), _
+                                           Amount(TxtTotalCost), Amount(TxtNetProfit))
+        FormSoftCost.UpDateSoftCost()
+    End Sub
+
+    ''' <summary>
+    ''' Empties the lists, the figures here and those on the soft cost screen.
+    ''' </summary>
+    Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClear.Click
+        Clear()
+        TxtPurchasePrice.Text = ""
+        TxtFinalSalePrice.Text = ""
+        TxtTotalSoftCost.Text = ""
+        TxtTotalHardCost.Text = ""
+        TxtTotalCost.Text = ""
+        TxtNetProfit.Text = ""
+        FormSoftCost.Clear()
     End Sub
 
     ''' <summary>

@@ -83,6 +83,16 @@ Public MustInherit Class WindowTest
         Call New HardCostTwoTableAdapter().Update(Data.HardCostTwo)
     End Sub
 
+    ''' <summary>Every text box on a form, inside group boxes and tabs too.</summary>
+    Protected Shared Function TextBoxesOf(ByVal parent As Control) As List(Of TextBox)
+        Dim Boxes As New List(Of TextBox)
+        For Each Child As Control In parent.Controls
+            If TypeOf Child Is TextBox Then Boxes.Add(CType(Child, TextBox))
+            Boxes.AddRange(TextBoxesOf(Child))
+        Next
+        Return Boxes
+    End Function
+
     ''' <summary>Chooses a customer, then a project, in the main window as a user picks them.</summary>
     Protected Sub Choose(ByVal customer As String, ByVal project As String)
         Main.CboCustName.DroppedDown = True

@@ -55,6 +55,7 @@ Public Class Frm0Main
         TxtTotalCost.Text = Format(Project.TotalCost, "Currency")
         TxtNetProfit.Text = Format(Project.NetProfit, "Currency")
         FormSoftCost.FillByProject()
+        FormHardCost.FillByProject()
     End Sub
 
     ''' <summary>
@@ -71,24 +72,27 @@ Public Class Frm0Main
     ''' </summary>
     Private Sub BtnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCalculate.Click
         FormSoftCost.Calculate()
+        FormHardCost.CalculateHardCost()
         TxtTotalSoftCost.Text = Format(SoftCostTotal, "Currency")
+        TxtTotalHardCost.Text = Format(HardCostTotal, "Currency")
         Dim TotalCost As Decimal = Amount(TxtPurchasePrice) + CDec(SoftCostTotal) + CDec(HardCostTotal)
         TxtTotalCost.Text = Format(TotalCost, "Currency")
         TxtNetProfit.Text = Format(Amount(TxtFinalSalePrice) - TotalCost, "Currency")
     End Sub
 
     ''' <summary>
-    ''' Writes the chosen project's figures, then its soft costs.
+    ''' Writes the chosen project's figures, then its soft costs and its hard costs.
     ''' </summary>
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         CustInfoTableAdapter.UpdateCusInfo(CboCustName.Text, CboCustProject.Text, Date.Today.ToShortDateString, Amount(TxtPurchasePrice), _
                                            Amount(TxtFinalSalePrice), Amount(TxtTotalSoftCost), Amount(TxtTotalHardCost), _
                                            Amount(TxtTotalCost), Amount(TxtNetProfit))
         FormSoftCost.UpDateSoftCost()
+        FormHardCost.UpdateHardCost()
     End Sub
 
     ''' <summary>
-    ''' Empties the lists, the figures here and those on the soft cost screen.
+    ''' Empties the lists, the figures here and those on the soft and hard cost screens.
     ''' </summary>
     Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClear.Click
         Clear()
@@ -99,6 +103,7 @@ Public Class Frm0Main
         TxtTotalCost.Text = ""
         TxtNetProfit.Text = ""
         FormSoftCost.Clear()
+        FormHardCost.Clear()
     End Sub
 
     ''' <summary>

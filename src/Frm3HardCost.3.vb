@@ -186,7 +186,7 @@ Partial Public Class Frm3HardCost
         ' then openings. Every variable declared above is set here before the sum.
         If Not IsNumeric(TxtFexistFooting.Text) Then FExistFootingSingle = 0 Else FExistFootingSingle = TxtFexistFooting.Text
         If Not IsNumeric(TxtFExistWalls.Text) Then FExistWallsSingle = 0 Else FExistWallsSingle = TxtFExistWalls.Text
-        If Not IsNumeric(TxtFExistWalls.Text) Then FExistWalls2Single = 0 Else FExistWalls2Single = TxtFExistWalls.Text
+        If Not IsNumeric(TxtFexistSlab.Text) Then FExistWalls2Single = 0 Else FExistWalls2Single = TxtFexistSlab.Text
         If Not IsNumeric(TxtFCapExistSlab.Text) Then FCapExistSlabSingle = 0 Else FCapExistSlabSingle = TxtFCapExistSlab.Text
         If Not IsNumeric(TxtFWaterProof.Text) Then FWaterProofSingle = 0 Else FWaterProofSingle = TxtFWaterProof.Text
         If Not IsNumeric(TxtFSumpPump.Text) Then FSumpPumpSingle = 0 Else FSumpPumpSingle = TxtFSumpPump.Text
@@ -201,7 +201,7 @@ Partial Public Class Frm3HardCost
         If Not IsNumeric(TxtNewSonotube.Text) Then FrNewSonotubeSingle = 0 Else FrNewSonotubeSingle = TxtNewSonotube.Text
         If Not IsNumeric(TxtNewTooth.Text) Then FrNewToothSingle = 0 Else FrNewToothSingle = TxtNewTooth.Text
         If Not IsNumeric(TxtFramingLabor.Text) Then FrFramingLaborSingle = 0 Else FrFramingLaborSingle = TxtFramingLabor.Text
-        If Not IsNumeric(TxtFramingLabor.Text) Then FrFramingMaterialSingle = 0 Else FrFramingMaterialSingle = TxtFramingLabor.Text
+        If Not IsNumeric(TxtFramingLumber.Text) Then FrFramingMaterialSingle = 0 Else FrFramingMaterialSingle = TxtFramingLumber.Text
         If Not IsNumeric(TxtTrusses.Text) Then FTrussesSingle = 0 Else FTrussesSingle = TxtTrusses.Text
         If Not IsNumeric(TxtSteelBeam.Text) Then FSteelBeamSingle = 0 Else FSteelBeamSingle = TxtSteelBeam.Text
         If Not IsNumeric(TxtMiscLumber.Text) Then FMiscLumberSingle = 0 Else FMiscLumberSingle = TxtMiscLumber.Text

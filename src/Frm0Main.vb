@@ -11,6 +11,7 @@ Public Class Frm0Main
         ' These screens hide instead of disposing, so what is typed in them stays.
         FormSoftCost = New Frm1SoftCost
         FormHardCost = New Frm3HardCost
+        FormNewCustProj = New FrmNewCustProj2
         FillCustomers()
     End Sub
 
@@ -155,6 +156,11 @@ Public Class Frm0Main
     Private Sub BtnHardCost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHardCost.Click
         FormHardCost.Show()
         FormHardCost.BringToFront()
+    End Sub
+
+    Private Sub BtnNewCustProj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNewCustProj.Click
+        FormNewCustProj.Show()
+        FormNewCustProj.BringToFront()
     End Sub
 
     Private Sub BtnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHelp.Click

@@ -33,11 +33,17 @@ Public Class StartTests
 
     <Test>
     Public Sub AboutShowsTheVersion()
+        ' My.Application.Info describes the entry assembly: the program when it runs, the test
+        ' runner here.
+        Dim Info = Global.Renovation12.My.MyProject.Application.Info
         Main.BtnAbout.PerformClick()
         Application.DoEvents()
-        Assert.AreEqual("Renovation 12", FormAbout.ApplicationTitle.Text)
-        Assert.AreEqual("Version 1.0.0.0", FormAbout.Version.Text)
+        Assert.AreEqual(Info.Title, FormAbout.ApplicationTitle.Text)
+        Assert.AreEqual("Version " & Info.Version.ToString, FormAbout.Version.Text)
+        Assert.AreEqual(Info.Copyright, FormAbout.Copyright.Text)
         FormAbout.OKButton.PerformClick()
+        Application.DoEvents()
+        Assert.IsTrue(FormAbout.IsDisposed)
     End Sub
 
     <Test>

@@ -15,8 +15,9 @@ Public MustInherit Class WindowTest
         Execute(IO.File.ReadAllText(IO.Path.Combine(TestContext.CurrentContext.TestDirectory, "Reno12DB.sql")))
         ' Mono's settings provider reads the runner's config file, not this assembly's copy of
         ' app.config, so the test hands the program app.config's connection string itself.
+        Dim Config = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(WindowTest).Assembly.Location)
         Global.Renovation12.My.MySettings.Default("Reno12DBConnectionString") =
-            Configuration.ConfigurationManager.ConnectionStrings("Renovation12.My.MySettings.Reno12DBConnectionString").ConnectionString
+            Config.ConnectionStrings.ConnectionStrings("Renovation12.My.MySettings.Reno12DBConnectionString").ConnectionString
         Main = Global.Renovation12.My.MyProject.Forms.Frm0Main
         Main.Show()
         Application.DoEvents()

@@ -3,20 +3,7 @@
 ''' </summary>
 <TestFixture>
 Public Class StartTests
-    Private Main As Frm0Main
-
-    <SetUp>
-    Public Sub ShowMainWindow()
-        Main = Global.Renovation12.My.MyProject.Forms.Frm0Main
-        Main.Show()
-        Application.DoEvents()
-    End Sub
-
-    <TearDown>
-    Public Sub CloseMainWindow()
-        Main.Close()
-        Application.DoEvents()
-    End Sub
+    Inherits WindowTest
 
     <Test>
     Public Sub LoadSetsMainForm()

@@ -108,11 +108,11 @@ Public Class Frm0Main
     End Sub
 
     ''' <summary>
-    ''' Empties the customer and project lists and their text, so that they are read again from
-    ''' the database; the figures stay.
+    ''' Reads the customers again, empties the project list and the text of both lists; the
+    ''' figures stay.
     ''' </summary>
     Public Sub Clear()
-        CboCustName.Items.Clear()
+        FillCustomers()
         CboCustName.Text = ""
         CboCustProject.Items.Clear()
         CboCustProject.Text = ""
@@ -130,7 +130,6 @@ Public Class Frm0Main
         HardCostTableAdapter.DeleteNameJob(CustName, CustProject)
         HardCostTwoTableAdapter.DeleteNameJob(CustName, CustProject)
         Clear()
-        FillCustomers()
     End Sub
 
     Private Sub BtnDeleteCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDeleteCustomer.Click
@@ -145,7 +144,6 @@ Public Class Frm0Main
         HardCostTableAdapter.DeleteName(CustName)
         HardCostTwoTableAdapter.DeleteName(CustName)
         Clear()
-        FillCustomers()
     End Sub
 
     Private Sub BtnSoftCost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSoftCost.Click

@@ -40,6 +40,7 @@ Public Class NewCustomerProjectTests
         CollectionAssert.AreEqual({"Smith", "Jones"}, Query("SELECT CustomerName FROM CustName").AsEnumerable().Select(Function(Row) Row(0)))
         CollectionAssert.AreEqual({"Smith", "Jones"}, Dialog.LBCustomers.Items)
         CollectionAssert.AreEqual({"Smith", "Jones"}, Dialog.CboChooseCustomer.Items)
+        CollectionAssert.AreEqual({"Smith", "Jones"}, Main.CboCustName.Items)
     End Sub
 
     <Test>
@@ -84,6 +85,7 @@ Public Class NewCustomerProjectTests
         Assert.AreEqual(300D, RowsOf("HardCostTwo", "Smith", "Kitchen").Rows(0)("heatFurnaceRepair"))
 
         Main.BtnClear.PerformClick()
+        CollectionAssert.AreEqual({"Smith"}, Main.CboCustName.Items)
         Choose("Smith", "Kitchen")
         CollectionAssert.AreEqual({"Bath", "Kitchen"}, Main.CboCustProject.Items)
         Assert.AreEqual("$100,000.00", Main.TxtPurchasePrice.Text)

@@ -3,8 +3,8 @@
 ''' that their Calculate subs leave in SoftCostTotal and HardCostTotal.
 ''' </summary>
 Public Class Frm0Main
-    Public SoftCostTotal As Single
-    Public HardCostTotal As Single
+    Public SoftCostTotal As Decimal
+    Public HardCostTotal As Decimal
 
     Private Sub Frm0Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MainForm = Me
@@ -60,14 +60,6 @@ Public Class Frm0Main
     End Sub
 
     ''' <summary>
-    ''' A figure box's amount; a blank or non-numeric box counts as 0.
-    ''' </summary>
-    Private Function Amount(ByVal Box As TextBox) As Decimal
-        If IsNumeric(Box.Text) = False Then Return 0
-        Return CDec(Box.Text)
-    End Function
-
-    ''' <summary>
     ''' Adds up the soft and hard costs; total cost = purchase price + soft total + hard total and
     ''' net profit = sale price - total cost.
     ''' </summary>
@@ -76,7 +68,7 @@ Public Class Frm0Main
         FormHardCost.CalculateHardCost()
         TxtTotalSoftCost.Text = Format(SoftCostTotal, "Currency")
         TxtTotalHardCost.Text = Format(HardCostTotal, "Currency")
-        Dim TotalCost As Decimal = Amount(TxtPurchasePrice) + CDec(SoftCostTotal) + CDec(HardCostTotal)
+        Dim TotalCost As Decimal = Amount(TxtPurchasePrice) + SoftCostTotal + HardCostTotal
         TxtTotalCost.Text = Format(TotalCost, "Currency")
         TxtNetProfit.Text = Format(Amount(TxtFinalSalePrice) - TotalCost, "Currency")
     End Sub

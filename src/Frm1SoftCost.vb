@@ -8,179 +8,177 @@ Public Class Frm1SoftCost
     ''' as 0 rather than raising an error.
     ''' </summary>
     Public Sub Calculate()
-        Dim Legal As Single
-        ' IsNumeric and CSng both accept currency text such as "$1,500.00" under the current
+        Dim Legal As Decimal
+        ' IsNumeric and CDec both accept currency text such as "$1,500.00" under the current
         ' culture, which is how FillByProject writes the boxes. So loaded figures add up without
         ' being reformatted.
         If IsNumeric(TxtLegal.Text) = False Then
             Legal = 0
         Else
-            Legal = CSng(TxtLegal.Text)
+            Legal = CDec(TxtLegal.Text)
         End If
 
-        Dim TitleIns As Single
+        Dim TitleIns As Decimal
         If IsNumeric(TxtTitleIns.Text) = False Then
             TitleIns = 0
         Else
-            TitleIns = CSng(TxtTitleIns.Text)
+            TitleIns = CDec(TxtTitleIns.Text)
         End If
 
-        Dim BuildRisk As Single
+        Dim BuildRisk As Decimal
         If IsNumeric(TxtBuildRisk.Text) = False Then
             BuildRisk = 0
         Else
-            BuildRisk = CSng(TxtBuildRisk.Text)
+            BuildRisk = CDec(TxtBuildRisk.Text)
         End If
 
-        Dim TitleXfr As Single
+        Dim TitleXfr As Decimal
         If IsNumeric(TxtTitleXfr.Text) = False Then
             TitleXfr = 0
         Else
-            TitleXfr = CSng(TxtTitleXfr.Text)
+            TitleXfr = CDec(TxtTitleXfr.Text)
         End If
 
-        Dim Record As Single
+        Dim Record As Decimal
         If IsNumeric(TxtRecording.Text) = False Then
             Record = 0
         Else
-            Record = CSng(TxtRecording.Text)
+            Record = CDec(TxtRecording.Text)
         End If
 
-        Dim Arch As Single
+        Dim Arch As Decimal
         If IsNumeric(TxtArch.Text) = False Then
             Arch = 0
         Else
-            Arch = CSng(TxtArch.Text)
+            Arch = CDec(TxtArch.Text)
         End If
 
-        Dim BuildPermit As Single
+        Dim BuildPermit As Decimal
         If IsNumeric(TxtBuildPermit.Text) = False Then
             BuildPermit = 0
         Else
-            BuildPermit = CSng(TxtBuildPermit.Text)
+            BuildPermit = CDec(TxtBuildPermit.Text)
         End If
 
-        Dim Engineering As Single
+        Dim Engineering As Decimal
         If IsNumeric(TxtEngineering.Text) = False Then
             Engineering = 0
         Else
-            Engineering = CSng(TxtEngineering.Text)
+            Engineering = CDec(TxtEngineering.Text)
         End If
 
-        Dim Surveying As Single
+        Dim Surveying As Decimal
         If IsNumeric(TxtSurveying.Text) = False Then
             Surveying = 0
         Else
-            Surveying = CSng(TxtSurveying.Text)
+            Surveying = CDec(TxtSurveying.Text)
         End If
 
-        Dim HomeInsp As Single
+        Dim HomeInsp As Decimal
         If IsNumeric(TxtHomeInsp.Text) = False Then
             HomeInsp = 0
         Else
-            HomeInsp = CSng(TxtHomeInsp.Text)
+            HomeInsp = CDec(TxtHomeInsp.Text)
         End If
 
-        Dim LoanOrigin As Single
+        Dim LoanOrigin As Decimal
         If IsNumeric(TxtLoanOrigin.Text) = False Then
             LoanOrigin = 0
         Else
-            LoanOrigin = CSng(TxtLoanOrigin.Text)
+            LoanOrigin = CDec(TxtLoanOrigin.Text)
         End If
 
-        Dim BankLegal As Single
+        Dim BankLegal As Decimal
         If IsNumeric(TxtBankLegal.Text) = False Then
             BankLegal = 0
         Else
-            BankLegal = CSng(TxtBankLegal.Text)
+            BankLegal = CDec(TxtBankLegal.Text)
         End If
 
-        Dim MrtgTax As Single
+        Dim MrtgTax As Decimal
         If IsNumeric(TxtMrtgTax.Text) = False Then
             MrtgTax = 0
         Else
-            MrtgTax = CSng(TxtMrtgTax.Text)
+            MrtgTax = CDec(TxtMrtgTax.Text)
         End If
 
-        Dim ProjectInt As Single
+        Dim ProjectInt As Decimal
         If IsNumeric(TxtProjectInterest.Text) = False Then
             ProjectInt = 0
         Else
-            ProjectInt = CSng(TxtProjectInterest.Text)
+            ProjectInt = CDec(TxtProjectInterest.Text)
         End If
 
-        Dim AppraisalFee As Single
+        Dim AppraisalFee As Decimal
         If IsNumeric(TxtAppraisalFee.Text) = False Then
             AppraisalFee = 0
         Else
-            AppraisalFee = CSng(TxtAppraisalFee.Text)
+            AppraisalFee = CDec(TxtAppraisalFee.Text)
         End If
 
-        Dim Liability As Single
+        Dim Liability As Decimal
         If IsNumeric(TxtLiab.Text) = False Then
             Liability = 0
         Else
-            Liability = CSng(TxtLiab.Text)
+            Liability = CDec(TxtLiab.Text)
         End If
 
-        Dim RealEstate As Single
+        Dim RealEstate As Decimal
         If IsNumeric(TxtRealestate.Text) = False Then
             RealEstate = 0
         Else
-            RealEstate = CSng(TxtRealestate.Text)
+            RealEstate = CDec(TxtRealestate.Text)
         End If
 
-        Dim LegalFeeSell As Single
+        Dim LegalFeeSell As Decimal
         If IsNumeric(TxtLegalSell.Text) = False Then
             LegalFeeSell = 0
         Else
-            LegalFeeSell = CSng(TxtLegalSell.Text)
+            LegalFeeSell = CDec(TxtLegalSell.Text)
         End If
 
-        Dim XferTaxSell As Single
+        Dim XferTaxSell As Decimal
         If IsNumeric(TxtXferSell.Text) = False Then
             XferTaxSell = 0
         Else
-            XferTaxSell = CSng(TxtXferSell.Text)
+            XferTaxSell = CDec(TxtXferSell.Text)
         End If
 
-        Dim StagingCost As Single
+        Dim StagingCost As Decimal
         If IsNumeric(TxtStaging.Text) = False Then
             StagingCost = 0
         Else
-            StagingCost = CSng(TxtStaging.Text)
+            StagingCost = CDec(TxtStaging.Text)
         End If
 
-        Dim Concessions As Single
+        Dim Concessions As Decimal
         If IsNumeric(TxtConseccion.Text) = False Then
             Concessions = 0
         Else
-            Concessions = CSng(TxtConseccion.Text)
+            Concessions = CDec(TxtConseccion.Text)
         End If
-        Dim WorkersComp As Single
+        Dim WorkersComp As Decimal
         If IsNumeric(TxtWC.Text) = False Then
             WorkersComp = 0
         Else
-            WorkersComp = CSng(TxtWC.Text)
+            WorkersComp = CDec(TxtWC.Text)
         End If
 
-        Dim Utility As Single
+        Dim Utility As Decimal
         If IsNumeric(TxtUtility.Text) = False Then
             Utility = 0
         Else
-            Utility = CSng(TxtUtility.Text)
+            Utility = CDec(TxtUtility.Text)
         End If
 
-        Dim PropTax As Single
+        Dim PropTax As Decimal
         If IsNumeric(TxtPropTax.Text) = False Then
             PropTax = 0
         Else
-            PropTax = CSng(TxtPropTax.Text)
+            PropTax = CDec(TxtPropTax.Text)
         End If
 
-        ' Single holds about 7 significant digits. A total of 1234567.89 is kept as 1234567.875,
-        ' so large totals lose their cents.
-        Dim TotSoftCost As Single
+        Dim TotSoftCost As Decimal
 
         TotSoftCost = Legal + TitleIns + BuildRisk + TitleXfr + Record + Arch + BuildPermit + Engineering + Surveying + HomeInsp + LoanOrigin + BankLegal + MrtgTax + ProjectInt + AppraisalFee + RealEstate _
             + LegalFeeSell + XferTaxSell + StagingCost + Liability + WorkersComp + Utility + PropTax + Concessions
@@ -228,33 +226,32 @@ Public Class Frm1SoftCost
         Dim CustName As String = MainForm.CboCustName.Text
         Dim CustProj As String = MainForm.CboCustProject.Text
 
-        ' Unlike Calculate, these conversions do not turn blank or non-numeric text into 0. Every
-        ' box must hold a number before saving, or the conversion throws and nothing is written.
-        ' Currency text such as "$1,500.00" converts.
-        Dim Legal As Decimal = TxtLegal.Text
-        Dim TitleIns As Decimal = TxtTitleIns.Text
-        Dim BuildRisk As Decimal = TxtBuildRisk.Text
-        Dim TitleXfr As Decimal = TxtTitleXfr.Text
-        Dim Record As Decimal = TxtRecording.Text
-        Dim Arch As Decimal = TxtArch.Text
-        Dim BuildPermit As Decimal = TxtBuildPermit.Text
-        Dim Engineering As Decimal = TxtEngineering.Text
-        Dim Surveying As Decimal = TxtSurveying.Text
-        Dim HomeInsp As Decimal = TxtHomeInsp.Text
-        Dim LoanOrigin As Decimal = TxtLoanOrigin.Text
-        Dim BankLegal As Decimal = TxtBankLegal.Text
-        Dim MrtgTax As Decimal = TxtMrtgTax.Text
-        Dim ProjectInt As Decimal = TxtProjectInterest.Text
-        Dim AppraisalFee As Decimal = TxtAppraisalFee.Text
-        Dim Liability As Decimal = TxtLiab.Text
-        Dim RealEstate As Decimal = TxtRealestate.Text
-        Dim LegalFeeSell As Decimal = TxtLegalSell.Text
-        Dim XferTaxSell As Decimal = TxtXferSell.Text
-        Dim StagingCost As Decimal = TxtStaging.Text
-        Dim Concessions As Decimal = TxtConseccion.Text
-        Dim WorkersComp As Decimal = TxtWC.Text
-        Dim Utility As Decimal = TxtUtility.Text
-        Dim PropTax As Decimal = TxtPropTax.Text
+        ' As in Calculate, blank or non-numeric text counts as 0. Currency text such as
+        ' "$1,500.00" converts.
+        Dim Legal As Decimal = Amount(TxtLegal)
+        Dim TitleIns As Decimal = Amount(TxtTitleIns)
+        Dim BuildRisk As Decimal = Amount(TxtBuildRisk)
+        Dim TitleXfr As Decimal = Amount(TxtTitleXfr)
+        Dim Record As Decimal = Amount(TxtRecording)
+        Dim Arch As Decimal = Amount(TxtArch)
+        Dim BuildPermit As Decimal = Amount(TxtBuildPermit)
+        Dim Engineering As Decimal = Amount(TxtEngineering)
+        Dim Surveying As Decimal = Amount(TxtSurveying)
+        Dim HomeInsp As Decimal = Amount(TxtHomeInsp)
+        Dim LoanOrigin As Decimal = Amount(TxtLoanOrigin)
+        Dim BankLegal As Decimal = Amount(TxtBankLegal)
+        Dim MrtgTax As Decimal = Amount(TxtMrtgTax)
+        Dim ProjectInt As Decimal = Amount(TxtProjectInterest)
+        Dim AppraisalFee As Decimal = Amount(TxtAppraisalFee)
+        Dim Liability As Decimal = Amount(TxtLiab)
+        Dim RealEstate As Decimal = Amount(TxtRealestate)
+        Dim LegalFeeSell As Decimal = Amount(TxtLegalSell)
+        Dim XferTaxSell As Decimal = Amount(TxtXferSell)
+        Dim StagingCost As Decimal = Amount(TxtStaging)
+        Dim Concessions As Decimal = Amount(TxtConseccion)
+        Dim WorkersComp As Decimal = Amount(TxtWC)
+        Dim Utility As Decimal = Amount(TxtUtility)
+        Dim PropTax As Decimal = Amount(TxtPropTax)
 
         ' Arguments go in the order UpdateSoftCost takes them. This order differs from Calculate:
         ' Liability comes before RealEstate, and Concessions before WorkersComp. Keep it when
@@ -283,9 +280,13 @@ Public Class Frm1SoftCost
         ' FillByNameJob replaces what SoftCostTbl holds with the rows matching this name and
         ' project.
         MainForm.SoftCostTblTableAdapter.FillByNameJob(MainForm.DataSet1.SoftCostTbl, CustomerName, CustomerProject)
-        ' Item(0) needs at least one matching row; with none it throws before any box is filled.
-        ' If several rows match, only the first is shown. Format "Currency" follows the current
-        ' culture, e.g. 1500 shows as "$1,500.00" under en-US.
+        ' With no matching row the boxes are emptied. If several rows match, only the first is
+        ' shown. Format "Currency" follows the current culture, e.g. 1500 shows as "$1,500.00"
+        ' under en-US.
+        If MainForm.DataSet1.SoftCostTbl.Count = 0 Then
+            Clear()
+            Exit Sub
+        End If
         TxtLegal.Text = Format(MainForm.DataSet1.SoftCostTbl.Item(0).LegalPurchase, "Currency")
         TxtTitleIns.Text = Format(MainForm.DataSet1.SoftCostTbl.Item(0).TitleIns, "Currency")
         TxtBuildRisk.Text = Format(MainForm.DataSet1.SoftCostTbl.Item(0).BuildersIns, "Currency")

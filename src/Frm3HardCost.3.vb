@@ -29,21 +29,21 @@ Partial Public Class Frm3HardCost
     ''' currency.
     ''' </summary>
     Private Sub DemoCalc()
-        Dim DAuxilaryBuildSingle As Single
-        Dim DCabsSingle As Single
-        Dim DCeramicSingle As Single
-        Dim DDumsterSingle As Single
-        Dim DEleSingle As Single
-        Dim DFlooringSingle As Single
-        Dim DFoundationSingle As Single
-        Dim DFramingSingle As Single
-        Dim DLandscapeSingle As Single
-        Dim DMiscLaborSingle As Single
-        Dim DPlumbLinesSingle As Single
+        Dim DAuxilaryBuildSingle As Decimal
+        Dim DCabsSingle As Decimal
+        Dim DCeramicSingle As Decimal
+        Dim DDumsterSingle As Decimal
+        Dim DEleSingle As Decimal
+        Dim DFlooringSingle As Decimal
+        Dim DFoundationSingle As Decimal
+        Dim DFramingSingle As Decimal
+        Dim DLandscapeSingle As Decimal
+        Dim DMiscLaborSingle As Decimal
+        Dim DPlumbLinesSingle As Decimal
 
-        Dim DRemoveEleSingle As Single
-        Dim DRemoveGasSingle As Single
-        Dim DSheetrockSingle As Single
+        Dim DRemoveEleSingle As Decimal
+        Dim DRemoveGasSingle As Decimal
+        Dim DSheetrockSingle As Decimal
 
 
         ' Blank or non-numeric text counts as zero instead of raising an error. IsNumeric uses the
@@ -67,8 +67,6 @@ Partial Public Class Frm3HardCost
         If Not IsNumeric(TxtDMiscLabor.Text) Then DMiscLaborSingle = 0 Else DMiscLaborSingle = TxtDMiscLabor.Text
 
 
-        ' Single keeps about seven significant digits. For example, 1234567.89 is stored as
-        ' 1234567.875, so large sections can be off by a few cents.
         tDemo = DEleSingle + DRemoveEleSingle + DRemoveGasSingle + DPlumbLinesSingle + DCabsSingle + DFlooringSingle + DCeramicSingle + _
             DSheetrockSingle + DFramingSingle + DFoundationSingle + DLandscapeSingle + DAuxilaryBuildSingle + DDumsterSingle + DMiscLaborSingle
 
@@ -82,26 +80,26 @@ Partial Public Class Frm3HardCost
     ''' Excavation and landscaping section. Both groups go into the single tExcavation subtotal.
     ''' </summary>
     Private Sub ExcavationCalc()
-        Dim EBackFillSingle As Single
-        Dim EDriveReplaceSingle As Single
-        Dim EEleTrenchSingle As Single
-        Dim EExpandSepticSingle As Single
-        Dim EExcavationSingle As Single
-        Dim EEtreeSingle As Single
-        Dim EFootingDrainSingle As Single
-        Dim EGasTrenchSingle As Single
-        Dim ELandscapeSingle As Single
-        Dim ERemoveOilTankSingle As Single
-        Dim EReplaceSepticSingle As Single
-        Dim EReplaceWaterMainSingle As Single
-        Dim ESlabFillSingle As Single
-        Dim ESonotubesSingle As Single
-        Dim EWaterProofSingle As Single
-        Dim EWaterTrenchSingle As Single
-        Dim EPlantingsSingle As Single
-        Dim EPaversSingle As Single
-        Dim EWallsSingle As Single
-        Dim EFeaturesSingle As Single
+        Dim EBackFillSingle As Decimal
+        Dim EDriveReplaceSingle As Decimal
+        Dim EEleTrenchSingle As Decimal
+        Dim EExpandSepticSingle As Decimal
+        Dim EExcavationSingle As Decimal
+        Dim EEtreeSingle As Decimal
+        Dim EFootingDrainSingle As Decimal
+        Dim EGasTrenchSingle As Decimal
+        Dim ELandscapeSingle As Decimal
+        Dim ERemoveOilTankSingle As Decimal
+        Dim EReplaceSepticSingle As Decimal
+        Dim EReplaceWaterMainSingle As Decimal
+        Dim ESlabFillSingle As Decimal
+        Dim ESonotubesSingle As Decimal
+        Dim EWaterProofSingle As Decimal
+        Dim EWaterTrenchSingle As Decimal
+        Dim EPlantingsSingle As Decimal
+        Dim EPaversSingle As Decimal
+        Dim EWallsSingle As Decimal
+        Dim EFeaturesSingle As Decimal
 
 
         If Not IsNumeric(TxtEtree.Text) Then EEtreeSingle = 0 Else EEtreeSingle = TxtEtree.Text
@@ -146,40 +144,40 @@ Partial Public Class Frm3HardCost
     ''' result goes to tFoundationFrame.
     ''' </summary>
     Private Sub FoundationCalc()
-        Dim FCapExistSlabSingle As Single
-        Dim FExistStoopRepairSingle As Single
+        Dim FCapExistSlabSingle As Decimal
+        Dim FExistStoopRepairSingle As Decimal
 
-        Dim FrFramingLaborSingle As Single
-        Dim FrDeckLaborSingle As Single
-        Dim FrNewFootingSingle As Single
+        Dim FrFramingLaborSingle As Decimal
+        Dim FrDeckLaborSingle As Decimal
+        Dim FrNewFootingSingle As Decimal
 
-        Dim FrFramingMaterialSingle As Single
-        Dim FrNewWallsSingle As Single
+        Dim FrFramingMaterialSingle As Decimal
+        Dim FrNewWallsSingle As Decimal
 
-        Dim FrNewStoopSingle As Single
-        Dim FrNewSonotubeSingle As Single
+        Dim FrNewStoopSingle As Decimal
+        Dim FrNewSonotubeSingle As Decimal
 
-        Dim FrNewToothSingle As Single
-        Dim FrNewWindowsSingle As Single
+        Dim FrNewToothSingle As Decimal
+        Dim FrNewWindowsSingle As Decimal
 
-        Dim FrNewSlabSingle As Single
-        Dim FrGarageDoorsSingle As Single
+        Dim FrNewSlabSingle As Decimal
+        Dim FrGarageDoorsSingle As Decimal
 
-        Dim FDeckMaterialSingle As Single
-        Dim FReplaceIntStairsSingle As Single
-        Dim FReplacementWindowsSingle As Single
-        Dim FExtDoorsSingle As Single
+        Dim FDeckMaterialSingle As Decimal
+        Dim FReplaceIntStairsSingle As Decimal
+        Dim FReplacementWindowsSingle As Decimal
+        Dim FExtDoorsSingle As Decimal
 
-        Dim FTrussesSingle As Single
-        Dim FSteelBeamSingle As Single
-        Dim FMiscLumberSingle As Single
+        Dim FTrussesSingle As Decimal
+        Dim FSteelBeamSingle As Decimal
+        Dim FMiscLumberSingle As Decimal
 
-        Dim FCutOpeningSingle As Single
-        Dim FExistFootingSingle As Single
-        Dim FExistWallsSingle As Single
-        Dim FExistWalls2Single As Single
-        Dim FWaterProofSingle As Single
-        Dim FSumpPumpSingle As Single
+        Dim FCutOpeningSingle As Decimal
+        Dim FExistFootingSingle As Decimal
+        Dim FExistWallsSingle As Decimal
+        Dim FExistWalls2Single As Decimal
+        Dim FWaterProofSingle As Decimal
+        Dim FSumpPumpSingle As Decimal
 
 
         ' Parsing is grouped by existing work, then new foundation work, then framing and lumber,
@@ -231,19 +229,19 @@ Partial Public Class Frm3HardCost
     ''' Roof and siding section. The result goes to tRoofSiding.
     ''' </summary>
     Private Sub RoofCalc()
-        Dim RMainRoofMaterialSingle As Single
-        Dim RMainRoofLaborSingle As Single
-        Dim RRemoveOldRoofSingle As Single
-        Dim RRemoveOldGutterSingle As Single
-        Dim RRoofDeckRepairsSingle As Single
+        Dim RMainRoofMaterialSingle As Decimal
+        Dim RMainRoofLaborSingle As Decimal
+        Dim RRemoveOldRoofSingle As Decimal
+        Dim RRemoveOldGutterSingle As Decimal
+        Dim RRoofDeckRepairsSingle As Decimal
 
-        Dim RNewGutterSingle As Single
-        Dim SSidingMaterialSingle As Single
-        Dim SSidingLaborSingle As Single
-        Dim SRemoveOldSidingSingle As Single
-        Dim SReplaceExistShutters As Single
+        Dim RNewGutterSingle As Decimal
+        Dim SSidingMaterialSingle As Decimal
+        Dim SSidingLaborSingle As Decimal
+        Dim SRemoveOldSidingSingle As Decimal
+        Dim SReplaceExistShutters As Decimal
 
-        Dim SUnderInsulationSingle As Single
+        Dim SUnderInsulationSingle As Decimal
 
 
         ' Roof items are parsed first and siding items second. Both groups feed the same total.
@@ -269,7 +267,7 @@ Partial Public Class Frm3HardCost
             SSidingMaterialSingle + SSidingLaborSingle + SRemoveOldSidingSingle + _
             SReplaceExistShutters + SUnderInsulationSingle
 
-        ' The displayed value is rounded for display only. tRoofSiding keeps the unrounded Single
+        ' The displayed value is rounded for display only. tRoofSiding keeps the unrounded amount
         ' that goes into the grand total.
         TxtTotalRoof.Text = Format(tRoofSiding, "Currency")
 
@@ -281,29 +279,29 @@ Partial Public Class Frm3HardCost
     ''' result goes to tMechanicals.
     ''' </summary>
     Private Sub MechanicalsCalc()
-        Dim AACchaseSingle As Single
-        Dim AACcompleteSingle As Single
-        Dim AACroughSingle As Single
+        Dim AACchaseSingle As Decimal
+        Dim AACcompleteSingle As Decimal
+        Dim AACroughSingle As Decimal
 
-        Dim BaseBoardReplaceSingle As Single
-        Dim ChimneyLinerSingle As Single
-        Dim EleFloorHeatSingle As Single
-        Dim ElePanelReplaceSingle As Single
-        Dim EleServiceReplaceSingle As Single
+        Dim BaseBoardReplaceSingle As Decimal
+        Dim ChimneyLinerSingle As Decimal
+        Dim EleFloorHeatSingle As Decimal
+        Dim ElePanelReplaceSingle As Decimal
+        Dim EleServiceReplaceSingle As Decimal
 
-        Dim FixturesSingle As Single
-        Dim FurnaceReplaceSingle As Single
-        Dim FurnaceRepairSingle As Single
-        Dim WaterMeterSingle As Single
-        Dim ReplaceDamagedPipesSingle As Single
+        Dim FixturesSingle As Decimal
+        Dim FurnaceReplaceSingle As Decimal
+        Dim FurnaceRepairSingle As Decimal
+        Dim WaterMeterSingle As Decimal
+        Dim ReplaceDamagedPipesSingle As Decimal
 
-        Dim ReplaceDamagedWasteSingle As Single
-        Dim WellPumpSingle As Single
-        Dim WellTankSingle As Single
-        Dim ChimneyReplaceSingle As Single
-        Dim ReplaceGasSingle As Single
-        Dim NewHeatLinesSingle As Single
-        Dim ReplaceWiringSingle As Single
+        Dim ReplaceDamagedWasteSingle As Decimal
+        Dim WellPumpSingle As Decimal
+        Dim WellTankSingle As Decimal
+        Dim ChimneyReplaceSingle As Decimal
+        Dim ReplaceGasSingle As Decimal
+        Dim NewHeatLinesSingle As Decimal
+        Dim ReplaceWiringSingle As Decimal
 
         If Not IsNumeric(TxtWaterMeter.Text) Then WaterMeterSingle = 0 Else WaterMeterSingle = TxtWaterMeter.Text
         If Not IsNumeric(TxtFixtures.Text) Then FixturesSingle = 0 Else FixturesSingle = TxtFixtures.Text
@@ -341,15 +339,15 @@ Partial Public Class Frm3HardCost
     ''' Insulation and sheetrock section. The result goes to tInsulationSheetrock.
     ''' </summary>
     Private Sub InsulationCalc()
-        Dim IFireCaulkSingle As Single
-        Dim IInsulationLaborSingle As Single
+        Dim IFireCaulkSingle As Decimal
+        Dim IInsulationLaborSingle As Decimal
 
-        Dim IInsulationFiberglassSingle As Single
-        Dim IInsulationFoamSingle As Single
+        Dim IInsulationFiberglassSingle As Decimal
+        Dim IInsulationFoamSingle As Decimal
 
-        Dim SSheetrockLabSingle As Single
-        Dim SSheetrockMatSingle As Single
-        Dim STapeNspackelSingle As Single
+        Dim SSheetrockLabSingle As Decimal
+        Dim SSheetrockMatSingle As Decimal
+        Dim STapeNspackelSingle As Decimal
 
         If Not IsNumeric(TxtInsulationLabor.Text) Then IInsulationLaborSingle = 0 Else IInsulationLaborSingle = TxtInsulationLabor.Text
         If Not IsNumeric(TxtInsulationFiberglass.Text) Then IInsulationFiberglassSingle = 0 Else IInsulationFiberglassSingle = TxtInsulationFiberglass.Text

@@ -2,10 +2,9 @@ Partial Public Class Frm3HardCost
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Requires that each of HardCost and HardCostTwo returns at least one row for the typed
-    ''' customer and project. Indexing row 0 of an empty table throws. Nothing here catches that, so
-    ''' the screen can end up partly filled. When several rows match, only the first row of each
-    ''' table is shown and the rest are ignored.
+    ''' When HardCost or HardCostTwo has no row for the typed customer and project, the screen is
+    ''' cleared. When several rows match, only the first row of each table is shown and the rest
+    ''' are ignored.
     ''' </summary>
     Public Sub FillByProject()
         Dim Project As String
@@ -22,6 +21,10 @@ Partial Public Class Frm3HardCost
         ' Both tables must be filled before any control reads row 0, because the later fields
         ' index HardCostTwo.
         MainForm.HardCostTwoTableAdapter.FillByNameJob(MainForm.DataSet1.HardCostTwo, CustomerName, Project)
+        If MainForm.DataSet1.HardCost.Count = 0 OrElse MainForm.DataSet1.HardCostTwo.Count = 0 Then
+            Clear()
+            Exit Sub
+        End If
         ' "Currency" formats with the current culture's symbol, grouping and two decimals. For
         ' example, 1234.5 shows as "$1,234.50" under en-US. The text is for display only and must
         ' be parsed with the same culture if it is read back as a number.
@@ -119,10 +122,7 @@ Partial Public Class Frm3HardCost
         TxtUnderInsulation.Text = Format$(MainForm.DataSet1.HardCost(0).sideUnderInsulation, "Currency")
         ' This is a stored total for the roofing and siding groups.
         TxtTotalRoof.Text = Format$(MainForm.DataSet1.HardCost(0).TotalRoofSiding, "Currency")
-        ' The remaining fields come from HardCostTwo instead of HardCost. If that table is empty,
-        ' the exception is raised here, after every HardCost field above has already been
-        ' overwritten. The form is then left with new values for demolition through roofing and
-        ' stale values for everything below.
+        ' The remaining fields come from HardCostTwo instead of HardCost.
         TxtWaterMeter.Text = Format$(MainForm.DataSet1.HardCostTwo(0).pWaterMeterReplace, "Currency")
         TxtFixtures.Text = Format$(MainForm.DataSet1.HardCostTwo(0).pFixtures, "Currency")
         TxtWellPump.Text = Format$(MainForm.DataSet1.HardCostTwo(0).pWellPump, "Currency")

@@ -43,7 +43,7 @@ Partial Public Class Frm3HardCost
     Friend WithEvents Label15 As System.Windows.Forms.Label
     ''' <summary>
     ''' Every cost box holds free text, not a number. An empty box, a stray space or a value with a
-    ''' currency sign has to be dealt with before it is turned into a Single, or the conversion
+    ''' currency sign has to be dealt with before it is turned into a Decimal, or the conversion
     ''' fails.
     ''' </summary>
     Friend WithEvents TxtDEle As System.Windows.Forms.TextBox
@@ -138,20 +138,15 @@ Partial Public Class Frm3HardCost
     ''' <summary>
     ''' These nine subtotals are public fields, so any code that can reach the form can read or
     ''' overwrite them, and setting one does not refresh its text box. A field that has never been
-    ''' assigned reads as 0, the same as a trade that really costs nothing. Single keeps about seven
-    ''' significant digits. Between 65,536 and 131,072 the gap between neighboring values is
-    ''' 0.0078125, which is still finer than a cent. Above 131,072 the gap is 0.015625, so some cent
-    ''' amounts can no longer be held exactly. For example, 1,234,567.89 is stored as 1,234,567.875.
-    ''' Adding several subtotals can push a running sum into that range even when each subtotal is
-    ''' small.
+    ''' assigned reads as 0, the same as a trade that really costs nothing.
     ''' </summary>
-    Public tDemo As Single
-    Public tExcavation As Single
-    Public tFoundationFrame As Single
-    Public tRoofSiding As Single
-    Public tMechanicals As Single
-    Public tInsulationSheetrock As Single
-    Public tTrimCabs As Single
-    Public tFloorFinishes As Single
-    Public tServiceMisc As Single
+    Public tDemo As Decimal
+    Public tExcavation As Decimal
+    Public tFoundationFrame As Decimal
+    Public tRoofSiding As Decimal
+    Public tMechanicals As Decimal
+    Public tInsulationSheetrock As Decimal
+    Public tTrimCabs As Decimal
+    Public tFloorFinishes As Decimal
+    Public tServiceMisc As Decimal
 End Class

@@ -1155,7 +1155,7 @@ Public Class FrmNewCustProj2
     End Sub
 
     Private Sub TxtCust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtCust.Click
-        Me.AcceptButton = AcceptButton
+        Me.AcceptButton = BtnAddCust
 
     End Sub
 
@@ -1183,16 +1183,16 @@ Public Class FrmNewCustProj2
 
         MainForm.Clear()
 
-        Me.AcceptButton = AcceptButton
+        Me.AcceptButton = BtnAddCust
     End Sub
 
     Private Sub TxtProj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtProj.Click
-        Me.AcceptButton = AcceptButton
+        Me.AcceptButton = BtnAddProject
     End Sub
 
     Private Sub TxtProj_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtProj.Enter
         ' Only a customer picked from the list gives SelectedIndex > -1. With a typed name the
-        ' project list is not refreshed and the Enter key is not bound to BtnAddProject.
+        ' project list is not refreshed and the Enter key is bound to BtnAddProject only by a click.
         If CboChooseCustomer.SelectedIndex > -1 Then
 
             Dim CustName As String = CboChooseCustomer.Text

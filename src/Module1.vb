@@ -11,4 +11,12 @@ Module Module1
     Friend FormNewCustProj As FrmNewCustProj2
 
     Public cJob As String
+
+    ''' <summary>
+    ''' A figure box's amount; a blank or non-numeric box counts as 0.
+    ''' </summary>
+    Friend Function Amount(ByVal Box As TextBox) As Decimal
+        If IsNumeric(Box.Text) = False Then Return 0
+        Return CDec(Box.Text)
+    End Function
 End Module

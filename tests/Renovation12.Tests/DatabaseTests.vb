@@ -97,6 +97,15 @@ Public Class DatabaseTests
         Assert.AreEqual("$20,000.00", Main.TxtTotalHardCost.Text)
         Assert.AreEqual("$121,234.56", Main.TxtTotalCost.Text)
         Assert.AreEqual("$128,765.94", Main.TxtNetProfit.Text)
+
+        ' A project with no soft cost or second hard cost row empties those screens.
+        Execute("DELETE FROM SoftCostTbl WHERE CustomerJob = @p0", "Bath")
+        Execute("DELETE FROM HardCostTwo WHERE CustomerJob = @p0", "Bath")
+        FormSoftCost.TxtLegal.Text = "1500"
+        FormHardCost.TxtDEle.Text = "2000"
+        Main.CboCustProject.SelectedItem = "Bath"
+        Assert.AreEqual("", FormSoftCost.TxtLegal.Text)
+        Assert.AreEqual("", FormHardCost.TxtDEle.Text)
     End Sub
 
     <Test>

@@ -29,7 +29,7 @@ Public Class HardCostTests
             Next
             Box.Text = "$1,000.50"
             FormHardCost.CalculateHardCost()
-            Assert.AreEqual(1000.5F, MainForm.HardCostTotal, Box.Name)
+            Assert.AreEqual(1000.5D, MainForm.HardCostTotal, Box.Name)
             For Each Total As TextBox In Totals
                 Dim Expected As String = If(TabOf(Total) Is TabOf(Box), "$1,000.50", "$0.00")
                 Assert.AreEqual(Expected, Total.Text, Box.Name & " in " & Total.Name)
@@ -48,6 +48,11 @@ Public Class HardCostTests
         Assert.AreEqual("$5,000.00", Main.TxtTotalHardCost.Text)
         Assert.AreEqual("$106,000.00", Main.TxtTotalCost.Text)
         Assert.AreEqual("$44,000.00", Main.TxtNetProfit.Text)
+
+        FormHardCost.TxtDEle.Text = "123456.78"
+        FormHardCost.TxtKitCab.Text = "100000.01"
+        Main.BtnCalculate.PerformClick()
+        Assert.AreEqual("$223,456.79", Main.TxtTotalHardCost.Text)
     End Sub
 
     <Test>
@@ -83,12 +88,16 @@ Public Class HardCostTests
     End Sub
 
     <Test>
-    Public Sub UpdateHardCostWithABlankBoxThrows()
+    Public Sub SaveProjectCountsABlankBoxAsZeroAndWritesBothTables()
         AddProject("Smith", "Kitchen")
+        Execute("UPDATE HardCostTwo SET pWaterMeterReplace = @p0", 50D)
         Choose("Smith", "Kitchen")
         FormHardCost.TxtDEle.Text = "700"
-        FormHardCost.TxtGarageDoors.Text = ""
-        Assert.Throws(Of InvalidCastException)(Sub() FormHardCost.UpdateHardCost())
-        Assert.AreEqual(0D, RowsOf("HardCost", "Smith", "Kitchen").Rows(0)("dElectrical"))
+        FormHardCost.TxtFurnaceRepair.Text = "300"
+        FormHardCost.TxtWaterMeter.Text = ""
+        Main.BtnSave.PerformClick()
+        Assert.AreEqual(700D, RowsOf("HardCost", "Smith", "Kitchen").Rows(0)("dElectrical"))
+        Assert.AreEqual(300D, RowsOf("HardCostTwo", "Smith", "Kitchen").Rows(0)("heatFurnaceRepair"))
+        Assert.AreEqual(0D, RowsOf("HardCostTwo", "Smith", "Kitchen").Rows(0)("pWaterMeterReplace"))
     End Sub
 End Class

@@ -35,12 +35,19 @@ Public Class NewCustomerProjectTests
         AddCustomer("Jones")
         AddCustomer("")
         AddCustomer("Smith")
+        ' Back in the customer box after the project box, the Enter key adds the customer.
+        Dialog.CboChooseCustomer.SelectedItem = "Smith"
+        Dialog.TxtProj.Focus()
+        Dialog.TxtCust.Focus()
+        Dialog.TxtCust.Text = "Brown"
+        Dialog.AcceptButton.PerformClick()
+        Application.DoEvents()
 
-        CollectionAssert.AreEqual({"Add Customer", "Add Customer", "Missing Customer Name.", "Used Name"}, MessageBoxTitles)
-        CollectionAssert.AreEqual({"Smith", "Jones"}, Query("SELECT CustomerName FROM CustName").AsEnumerable().Select(Function(Row) Row(0)))
-        CollectionAssert.AreEqual({"Smith", "Jones"}, Dialog.LBCustomers.Items)
-        CollectionAssert.AreEqual({"Smith", "Jones"}, Dialog.CboChooseCustomer.Items)
-        CollectionAssert.AreEqual({"Smith", "Jones"}, Main.CboCustName.Items)
+        CollectionAssert.AreEqual({"Add Customer", "Add Customer", "Missing Customer Name.", "Used Name", "Add Customer"}, MessageBoxTitles)
+        CollectionAssert.AreEqual({"Smith", "Jones", "Brown"}, Query("SELECT CustomerName FROM CustName").AsEnumerable().Select(Function(Row) Row(0)))
+        CollectionAssert.AreEqual({"Smith", "Jones", "Brown"}, Dialog.LBCustomers.Items)
+        CollectionAssert.AreEqual({"Smith", "Jones", "Brown"}, Dialog.CboChooseCustomer.Items)
+        CollectionAssert.AreEqual({"Smith", "Jones", "Brown"}, Main.CboCustName.Items)
     End Sub
 
     <Test>

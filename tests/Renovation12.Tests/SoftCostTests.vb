@@ -14,12 +14,12 @@ Public Class SoftCostTests
         Assert.AreEqual("$1,500.00", FormSoftCost.TxtLegal.Text)
 
         FormSoftCost.Calculate()
-        Assert.AreEqual(2760.25F, MainForm.SoftCostTotal)
+        Assert.AreEqual(2760.25D, MainForm.SoftCostTotal)
 
         FormSoftCost.TxtPropTax.Text = ""
         FormSoftCost.TxtConseccion.Text = "ten"
         FormSoftCost.Calculate()
-        Assert.AreEqual(1750.25F, MainForm.SoftCostTotal)
+        Assert.AreEqual(1750.25D, MainForm.SoftCostTotal)
     End Sub
 
     <Test>
@@ -38,6 +38,12 @@ Public Class SoftCostTests
         Main.BtnCalculate.PerformClick()
         Assert.AreEqual("$2,000.00", Main.TxtTotalCost.Text)
         Assert.AreEqual("($2,000.00)", Main.TxtNetProfit.Text)
+
+        FormSoftCost.TxtLegal.Text = "123456.78"
+        FormSoftCost.TxtStaging.Text = "100000.01"
+        Main.BtnCalculate.PerformClick()
+        Assert.AreEqual("$223,456.79", Main.TxtTotalSoftCost.Text)
+        Assert.AreEqual("$223,456.79", Main.TxtTotalCost.Text)
     End Sub
 
     <Test>
@@ -72,12 +78,14 @@ Public Class SoftCostTests
     End Sub
 
     <Test>
-    Public Sub UpDateSoftCostWithABlankBoxThrowsAndWritesNothing()
+    Public Sub SaveProjectCountsABlankBoxAsZero()
         AddProject("Smith", "Kitchen")
+        Execute("UPDATE SoftCostTbl SET PropTax = @p0", 50D)
         Choose("Smith", "Kitchen")
         FormSoftCost.TxtLegal.Text = "700"
         FormSoftCost.TxtPropTax.Text = ""
-        Assert.Throws(Of InvalidCastException)(Sub() FormSoftCost.UpDateSoftCost())
-        Assert.AreEqual(0D, RowsOf("SoftCostTbl", "Smith", "Kitchen").Rows(0)("LegalPurchase"))
+        Main.BtnSave.PerformClick()
+        Assert.AreEqual(700D, RowsOf("SoftCostTbl", "Smith", "Kitchen").Rows(0)("LegalPurchase"))
+        Assert.AreEqual(0D, RowsOf("SoftCostTbl", "Smith", "Kitchen").Rows(0)("PropTax"))
     End Sub
 End Class

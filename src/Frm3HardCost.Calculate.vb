@@ -29,46 +29,46 @@ Partial Public Class Frm3HardCost
     ''' currency.
     ''' </summary>
     Private Sub DemoCalc()
-        Dim DAuxilaryBuildSingle As Decimal
-        Dim DCabsSingle As Decimal
-        Dim DCeramicSingle As Decimal
-        Dim DDumsterSingle As Decimal
-        Dim DEleSingle As Decimal
-        Dim DFlooringSingle As Decimal
-        Dim DFoundationSingle As Decimal
-        Dim DFramingSingle As Decimal
-        Dim DLandscapeSingle As Decimal
-        Dim DMiscLaborSingle As Decimal
-        Dim DPlumbLinesSingle As Decimal
+        Dim DAuxilaryBuild As Decimal
+        Dim DCabs As Decimal
+        Dim DCeramic As Decimal
+        Dim DDumster As Decimal
+        Dim DEle As Decimal
+        Dim DFlooring As Decimal
+        Dim DFoundation As Decimal
+        Dim DFraming As Decimal
+        Dim DLandscape As Decimal
+        Dim DMiscLabor As Decimal
+        Dim DPlumbLines As Decimal
 
-        Dim DRemoveEleSingle As Decimal
-        Dim DRemoveGasSingle As Decimal
-        Dim DSheetrockSingle As Decimal
+        Dim DRemoveEle As Decimal
+        Dim DRemoveGas As Decimal
+        Dim DSheetrock As Decimal
 
 
         ' Blank or non-numeric text counts as zero instead of raising an error. IsNumeric uses the
         ' current culture, so entries such as "1,200" or "$1,200" are accepted. Negative amounts
         ' also pass and lower the total.
-        If Not IsNumeric(TxtDEle.Text) Then DEleSingle = 0 Else DEleSingle = TxtDEle.Text
-        If Not IsNumeric(TxtDRemoveEle.Text) Then DRemoveEleSingle = 0 Else DRemoveEleSingle = TxtDRemoveEle.Text
-        If Not IsNumeric(TxtDRemoveGas.Text) Then DRemoveGasSingle = 0 Else DRemoveGasSingle = TxtDRemoveGas.Text
-        If Not IsNumeric(TxtDPlumbLines.Text) Then DPlumbLinesSingle = 0 Else DPlumbLinesSingle = TxtDPlumbLines.Text
-        If Not IsNumeric(TxtDCabs.Text) Then DCabsSingle = 0 Else DCabsSingle = TxtDCabs.Text
-        If Not IsNumeric(TxtDFlooring.Text) Then DFlooringSingle = 0 Else DFlooringSingle = TxtDFlooring.Text
-        If Not IsNumeric(TxtDCeramic.Text) Then DCeramicSingle = 0 Else DCeramicSingle = TxtDCeramic.Text
-        If Not IsNumeric(TxtDSheetrock.Text) Then DSheetrockSingle = 0 Else DSheetrockSingle = TxtDSheetrock.Text
-        If Not IsNumeric(TxtDFraming.Text) Then DFramingSingle = 0 Else DFramingSingle = TxtDFraming.Text
-        If Not IsNumeric(TxtDFoundation.Text) Then DFoundationSingle = 0 Else DFoundationSingle = TxtDFoundation.Text
+        If Not IsNumeric(TxtDEle.Text) Then DEle = 0 Else DEle = TxtDEle.Text
+        If Not IsNumeric(TxtDRemoveEle.Text) Then DRemoveEle = 0 Else DRemoveEle = TxtDRemoveEle.Text
+        If Not IsNumeric(TxtDRemoveGas.Text) Then DRemoveGas = 0 Else DRemoveGas = TxtDRemoveGas.Text
+        If Not IsNumeric(TxtDPlumbLines.Text) Then DPlumbLines = 0 Else DPlumbLines = TxtDPlumbLines.Text
+        If Not IsNumeric(TxtDCabs.Text) Then DCabs = 0 Else DCabs = TxtDCabs.Text
+        If Not IsNumeric(TxtDFlooring.Text) Then DFlooring = 0 Else DFlooring = TxtDFlooring.Text
+        If Not IsNumeric(TxtDCeramic.Text) Then DCeramic = 0 Else DCeramic = TxtDCeramic.Text
+        If Not IsNumeric(TxtDSheetrock.Text) Then DSheetrock = 0 Else DSheetrock = TxtDSheetrock.Text
+        If Not IsNumeric(TxtDFraming.Text) Then DFraming = 0 Else DFraming = TxtDFraming.Text
+        If Not IsNumeric(TxtDFoundation.Text) Then DFoundation = 0 Else DFoundation = TxtDFoundation.Text
         ' TxtDLandscape is a demolition item. It is a separate box from TxtLandscapeRepairs in the
         ' excavation section, so the two amounts add up rather than overlap.
-        If Not IsNumeric(TxtDLandscape.Text) Then DLandscapeSingle = 0 Else DLandscapeSingle = TxtDLandscape.Text
-        If Not IsNumeric(TxtDAuxilaryBuild.Text) Then DAuxilaryBuildSingle = 0 Else DAuxilaryBuildSingle = TxtDAuxilaryBuild.Text
-        If Not IsNumeric(TxtDDumster.Text) Then DDumsterSingle = 0 Else DDumsterSingle = TxtDDumster.Text
-        If Not IsNumeric(TxtDMiscLabor.Text) Then DMiscLaborSingle = 0 Else DMiscLaborSingle = TxtDMiscLabor.Text
+        If Not IsNumeric(TxtDLandscape.Text) Then DLandscape = 0 Else DLandscape = TxtDLandscape.Text
+        If Not IsNumeric(TxtDAuxilaryBuild.Text) Then DAuxilaryBuild = 0 Else DAuxilaryBuild = TxtDAuxilaryBuild.Text
+        If Not IsNumeric(TxtDDumster.Text) Then DDumster = 0 Else DDumster = TxtDDumster.Text
+        If Not IsNumeric(TxtDMiscLabor.Text) Then DMiscLabor = 0 Else DMiscLabor = TxtDMiscLabor.Text
 
 
-        tDemo = DEleSingle + DRemoveEleSingle + DRemoveGasSingle + DPlumbLinesSingle + DCabsSingle + DFlooringSingle + DCeramicSingle + _
-            DSheetrockSingle + DFramingSingle + DFoundationSingle + DLandscapeSingle + DAuxilaryBuildSingle + DDumsterSingle + DMiscLaborSingle
+        tDemo = DEle + DRemoveEle + DRemoveGas + DPlumbLines + DCabs + DFlooring + DCeramic + _
+            DSheetrock + DFraming + DFoundation + DLandscape + DAuxilaryBuild + DDumster + DMiscLabor
 
         ' The "Currency" format follows the current culture. Under en-US, 1500 shows as
         ' "$1,500.00".
@@ -80,57 +80,57 @@ Partial Public Class Frm3HardCost
     ''' Excavation and landscaping section. Both groups go into the single tExcavation subtotal.
     ''' </summary>
     Private Sub ExcavationCalc()
-        Dim EBackFillSingle As Decimal
-        Dim EDriveReplaceSingle As Decimal
-        Dim EEleTrenchSingle As Decimal
-        Dim EExpandSepticSingle As Decimal
-        Dim EExcavationSingle As Decimal
-        Dim EEtreeSingle As Decimal
-        Dim EFootingDrainSingle As Decimal
-        Dim EGasTrenchSingle As Decimal
-        Dim ELandscapeSingle As Decimal
-        Dim ERemoveOilTankSingle As Decimal
-        Dim EReplaceSepticSingle As Decimal
-        Dim EReplaceWaterMainSingle As Decimal
-        Dim ESlabFillSingle As Decimal
-        Dim ESonotubesSingle As Decimal
-        Dim EWaterProofSingle As Decimal
-        Dim EWaterTrenchSingle As Decimal
-        Dim EPlantingsSingle As Decimal
-        Dim EPaversSingle As Decimal
-        Dim EWallsSingle As Decimal
-        Dim EFeaturesSingle As Decimal
+        Dim EBackFill As Decimal
+        Dim EDriveReplace As Decimal
+        Dim EEleTrench As Decimal
+        Dim EExpandSeptic As Decimal
+        Dim EExcavation As Decimal
+        Dim EEtree As Decimal
+        Dim EFootingDrain As Decimal
+        Dim EGasTrench As Decimal
+        Dim ELandscape As Decimal
+        Dim ERemoveOilTank As Decimal
+        Dim EReplaceSeptic As Decimal
+        Dim EReplaceWaterMain As Decimal
+        Dim ESlabFill As Decimal
+        Dim ESonotubes As Decimal
+        Dim EWaterProof As Decimal
+        Dim EWaterTrench As Decimal
+        Dim EPlantings As Decimal
+        Dim EPavers As Decimal
+        Dim EWalls As Decimal
+        Dim EFeatures As Decimal
 
 
-        If Not IsNumeric(TxtEtree.Text) Then EEtreeSingle = 0 Else EEtreeSingle = TxtEtree.Text
-        If Not IsNumeric(TxtEExcavation.Text) Then EExcavationSingle = 0 Else EExcavationSingle = TxtEExcavation.Text
-        If Not IsNumeric(TxtESlabFill.Text) Then ESlabFillSingle = 0 Else ESlabFillSingle = TxtESlabFill.Text
-        If Not IsNumeric(TxtEBackFill.Text) Then EBackFillSingle = 0 Else EBackFillSingle = TxtEBackFill.Text
-        If Not IsNumeric(TxtEFootingDrain.Text) Then EFootingDrainSingle = 0 Else EFootingDrainSingle = TxtEFootingDrain.Text
-        If Not IsNumeric(TxtEWaterProof.Text) Then EWaterProofSingle = 0 Else EWaterProofSingle = TxtEWaterProof.Text
-        If Not IsNumeric(TxtESonotubes.Text) Then ESonotubesSingle = 0 Else ESonotubesSingle = TxtESonotubes.Text
-        If Not IsNumeric(TxtERemoveOilTank.Text) Then ERemoveOilTankSingle = 0 Else ERemoveOilTankSingle = TxtERemoveOilTank.Text
-        If Not IsNumeric(TxtEEleTrench.Text) Then EEleTrenchSingle = 0 Else EEleTrenchSingle = TxtEEleTrench.Text
-        If Not IsNumeric(TxtEWaterTrench.Text) Then EWaterTrenchSingle = 0 Else EWaterTrenchSingle = TxtEWaterTrench.Text
-        If Not IsNumeric(TxtEGasTrench.Text) Then EGasTrenchSingle = 0 Else EGasTrenchSingle = TxtEGasTrench.Text
-        If Not IsNumeric(TxtEExpandSeptic.Text) Then EExpandSepticSingle = 0 Else EExpandSepticSingle = TxtEExpandSeptic.Text
-        If Not IsNumeric(TxtEDriveReplace.Text) Then EDriveReplaceSingle = 0 Else EDriveReplaceSingle = TxtEDriveReplace.Text
-        If Not IsNumeric(TxtEReplaceWaterMain.Text) Then EReplaceWaterMainSingle = 0 Else EReplaceWaterMainSingle = TxtEReplaceWaterMain.Text
-        If Not IsNumeric(TxtEReplaceSeptic.Text) Then EReplaceSepticSingle = 0 Else EReplaceSepticSingle = TxtEReplaceSeptic.Text
+        If Not IsNumeric(TxtEtree.Text) Then EEtree = 0 Else EEtree = TxtEtree.Text
+        If Not IsNumeric(TxtEExcavation.Text) Then EExcavation = 0 Else EExcavation = TxtEExcavation.Text
+        If Not IsNumeric(TxtESlabFill.Text) Then ESlabFill = 0 Else ESlabFill = TxtESlabFill.Text
+        If Not IsNumeric(TxtEBackFill.Text) Then EBackFill = 0 Else EBackFill = TxtEBackFill.Text
+        If Not IsNumeric(TxtEFootingDrain.Text) Then EFootingDrain = 0 Else EFootingDrain = TxtEFootingDrain.Text
+        If Not IsNumeric(TxtEWaterProof.Text) Then EWaterProof = 0 Else EWaterProof = TxtEWaterProof.Text
+        If Not IsNumeric(TxtESonotubes.Text) Then ESonotubes = 0 Else ESonotubes = TxtESonotubes.Text
+        If Not IsNumeric(TxtERemoveOilTank.Text) Then ERemoveOilTank = 0 Else ERemoveOilTank = TxtERemoveOilTank.Text
+        If Not IsNumeric(TxtEEleTrench.Text) Then EEleTrench = 0 Else EEleTrench = TxtEEleTrench.Text
+        If Not IsNumeric(TxtEWaterTrench.Text) Then EWaterTrench = 0 Else EWaterTrench = TxtEWaterTrench.Text
+        If Not IsNumeric(TxtEGasTrench.Text) Then EGasTrench = 0 Else EGasTrench = TxtEGasTrench.Text
+        If Not IsNumeric(TxtEExpandSeptic.Text) Then EExpandSeptic = 0 Else EExpandSeptic = TxtEExpandSeptic.Text
+        If Not IsNumeric(TxtEDriveReplace.Text) Then EDriveReplace = 0 Else EDriveReplace = TxtEDriveReplace.Text
+        If Not IsNumeric(TxtEReplaceWaterMain.Text) Then EReplaceWaterMain = 0 Else EReplaceWaterMain = TxtEReplaceWaterMain.Text
+        If Not IsNumeric(TxtEReplaceSeptic.Text) Then EReplaceSeptic = 0 Else EReplaceSeptic = TxtEReplaceSeptic.Text
         ' The landscaping boxes (TxtLandscapeRepairs and the TxtL fields) have no subtotal of
         ' their own here. They appear only inside the excavation total.
-        If Not IsNumeric(TxtLandscapeRepairs.Text) Then ELandscapeSingle = 0 Else ELandscapeSingle = TxtLandscapeRepairs.Text
-        If Not IsNumeric(TxtLPlantings.Text) Then EPlantingsSingle = 0 Else EPlantingsSingle = TxtLPlantings.Text
-        If Not IsNumeric(TxtLPavers.Text) Then EPaversSingle = 0 Else EPaversSingle = TxtLPavers.Text
-        If Not IsNumeric(TxtLWalls.Text) Then EWallsSingle = 0 Else EWallsSingle = TxtLWalls.Text
-        If Not IsNumeric(TxtLFeatures.Text) Then EFeaturesSingle = 0 Else EFeaturesSingle = TxtLFeatures.Text
+        If Not IsNumeric(TxtLandscapeRepairs.Text) Then ELandscape = 0 Else ELandscape = TxtLandscapeRepairs.Text
+        If Not IsNumeric(TxtLPlantings.Text) Then EPlantings = 0 Else EPlantings = TxtLPlantings.Text
+        If Not IsNumeric(TxtLPavers.Text) Then EPavers = 0 Else EPavers = TxtLPavers.Text
+        If Not IsNumeric(TxtLWalls.Text) Then EWalls = 0 Else EWalls = TxtLWalls.Text
+        If Not IsNumeric(TxtLFeatures.Text) Then EFeatures = 0 Else EFeatures = TxtLFeatures.Text
 
         ' There are twenty terms here. A box added to the form counts toward the total only if it
         ' is parsed above and added to this sum.
-        tExcavation = EEtreeSingle + EExcavationSingle + ESlabFillSingle + EBackFillSingle + EFootingDrainSingle + EWaterProofSingle + _
-            ESonotubesSingle + ERemoveOilTankSingle + EEleTrenchSingle + EWaterTrenchSingle + EGasTrenchSingle + EExpandSepticSingle + _
-            EDriveReplaceSingle + EReplaceWaterMainSingle + EReplaceSepticSingle + ELandscapeSingle + EPlantingsSingle + EPaversSingle + EWallsSingle + _
-            EFeaturesSingle
+        tExcavation = EEtree + EExcavation + ESlabFill + EBackFill + EFootingDrain + EWaterProof + _
+            ESonotubes + ERemoveOilTank + EEleTrench + EWaterTrench + EGasTrench + EExpandSeptic + _
+            EDriveReplace + EReplaceWaterMain + EReplaceSeptic + ELandscape + EPlantings + EPavers + EWalls + _
+            EFeatures
 
 
         ' The subtotal shown matches tExcavation exactly. The grand total reuses this field and
@@ -144,82 +144,82 @@ Partial Public Class Frm3HardCost
     ''' result goes to tFoundationFrame.
     ''' </summary>
     Private Sub FoundationCalc()
-        Dim FCapExistSlabSingle As Decimal
-        Dim FExistStoopRepairSingle As Decimal
+        Dim FCapExistSlab As Decimal
+        Dim FExistStoopRepair As Decimal
 
-        Dim FrFramingLaborSingle As Decimal
-        Dim FrDeckLaborSingle As Decimal
-        Dim FrNewFootingSingle As Decimal
+        Dim FrFramingLabor As Decimal
+        Dim FrDeckLabor As Decimal
+        Dim FrNewFooting As Decimal
 
-        Dim FrFramingMaterialSingle As Decimal
-        Dim FrNewWallsSingle As Decimal
+        Dim FrFramingMaterial As Decimal
+        Dim FrNewWalls As Decimal
 
-        Dim FrNewStoopSingle As Decimal
-        Dim FrNewSonotubeSingle As Decimal
+        Dim FrNewStoop As Decimal
+        Dim FrNewSonotube As Decimal
 
-        Dim FrNewToothSingle As Decimal
-        Dim FrNewWindowsSingle As Decimal
+        Dim FrNewTooth As Decimal
+        Dim FrNewWindows As Decimal
 
-        Dim FrNewSlabSingle As Decimal
-        Dim FrGarageDoorsSingle As Decimal
+        Dim FrNewSlab As Decimal
+        Dim FrGarageDoors As Decimal
 
-        Dim FDeckMaterialSingle As Decimal
-        Dim FReplaceIntStairsSingle As Decimal
-        Dim FReplacementWindowsSingle As Decimal
-        Dim FExtDoorsSingle As Decimal
+        Dim FDeckMaterial As Decimal
+        Dim FReplaceIntStairs As Decimal
+        Dim FReplacementWindows As Decimal
+        Dim FExtDoors As Decimal
 
-        Dim FTrussesSingle As Decimal
-        Dim FSteelBeamSingle As Decimal
-        Dim FMiscLumberSingle As Decimal
+        Dim FTrusses As Decimal
+        Dim FSteelBeam As Decimal
+        Dim FMiscLumber As Decimal
 
-        Dim FCutOpeningSingle As Decimal
-        Dim FExistFootingSingle As Decimal
-        Dim FExistWallsSingle As Decimal
-        Dim FExistWalls2Single As Decimal
-        Dim FWaterProofSingle As Decimal
-        Dim FSumpPumpSingle As Decimal
+        Dim FCutOpening As Decimal
+        Dim FExistFooting As Decimal
+        Dim FExistWalls As Decimal
+        Dim FExistSlab As Decimal
+        Dim FWaterProof As Decimal
+        Dim FSumpPump As Decimal
 
 
         ' Parsing is grouped by existing work, then new foundation work, then framing and lumber,
         ' then openings. Every variable declared above is set here before the sum.
-        If Not IsNumeric(TxtFexistFooting.Text) Then FExistFootingSingle = 0 Else FExistFootingSingle = TxtFexistFooting.Text
-        If Not IsNumeric(TxtFExistWalls.Text) Then FExistWallsSingle = 0 Else FExistWallsSingle = TxtFExistWalls.Text
-        If Not IsNumeric(TxtFexistSlab.Text) Then FExistWalls2Single = 0 Else FExistWalls2Single = TxtFexistSlab.Text
-        If Not IsNumeric(TxtFCapExistSlab.Text) Then FCapExistSlabSingle = 0 Else FCapExistSlabSingle = TxtFCapExistSlab.Text
-        If Not IsNumeric(TxtFWaterProof.Text) Then FWaterProofSingle = 0 Else FWaterProofSingle = TxtFWaterProof.Text
-        If Not IsNumeric(TxtFSumpPump.Text) Then FSumpPumpSingle = 0 Else FSumpPumpSingle = TxtFSumpPump.Text
+        If Not IsNumeric(TxtFexistFooting.Text) Then FExistFooting = 0 Else FExistFooting = TxtFexistFooting.Text
+        If Not IsNumeric(TxtFExistWalls.Text) Then FExistWalls = 0 Else FExistWalls = TxtFExistWalls.Text
+        If Not IsNumeric(TxtFexistSlab.Text) Then FExistSlab = 0 Else FExistSlab = TxtFexistSlab.Text
+        If Not IsNumeric(TxtFCapExistSlab.Text) Then FCapExistSlab = 0 Else FCapExistSlab = TxtFCapExistSlab.Text
+        If Not IsNumeric(TxtFWaterProof.Text) Then FWaterProof = 0 Else FWaterProof = TxtFWaterProof.Text
+        If Not IsNumeric(TxtFSumpPump.Text) Then FSumpPump = 0 Else FSumpPump = TxtFSumpPump.Text
 
-        If Not IsNumeric(TxtFCutOpening.Text) Then FCutOpeningSingle = 0 Else FCutOpeningSingle = TxtFCutOpening.Text
-        If Not IsNumeric(TxtFExistStoopRepair.Text) Then FExistStoopRepairSingle = 0 Else FExistStoopRepairSingle = TxtFExistStoopRepair.Text
-        If Not IsNumeric(TxtNewFooting.Text) Then FrNewFootingSingle = 0 Else FrNewFootingSingle = TxtNewFooting.Text
-        If Not IsNumeric(TxtNewWalls.Text) Then FrNewWallsSingle = 0 Else FrNewWallsSingle = TxtNewWalls.Text
+        If Not IsNumeric(TxtFCutOpening.Text) Then FCutOpening = 0 Else FCutOpening = TxtFCutOpening.Text
+        If Not IsNumeric(TxtFExistStoopRepair.Text) Then FExistStoopRepair = 0 Else FExistStoopRepair = TxtFExistStoopRepair.Text
+        If Not IsNumeric(TxtNewFooting.Text) Then FrNewFooting = 0 Else FrNewFooting = TxtNewFooting.Text
+        If Not IsNumeric(TxtNewWalls.Text) Then FrNewWalls = 0 Else FrNewWalls = TxtNewWalls.Text
 
-        If Not IsNumeric(TxtNewSlab.Text) Then FrNewSlabSingle = 0 Else FrNewSlabSingle = TxtNewSlab.Text
-        If Not IsNumeric(TxtNewStoop.Text) Then FrNewStoopSingle = 0 Else FrNewStoopSingle = TxtNewStoop.Text
-        If Not IsNumeric(TxtNewSonotube.Text) Then FrNewSonotubeSingle = 0 Else FrNewSonotubeSingle = TxtNewSonotube.Text
-        If Not IsNumeric(TxtNewTooth.Text) Then FrNewToothSingle = 0 Else FrNewToothSingle = TxtNewTooth.Text
-        If Not IsNumeric(TxtFramingLabor.Text) Then FrFramingLaborSingle = 0 Else FrFramingLaborSingle = TxtFramingLabor.Text
-        If Not IsNumeric(TxtFramingLumber.Text) Then FrFramingMaterialSingle = 0 Else FrFramingMaterialSingle = TxtFramingLumber.Text
-        If Not IsNumeric(TxtTrusses.Text) Then FTrussesSingle = 0 Else FTrussesSingle = TxtTrusses.Text
-        If Not IsNumeric(TxtSteelBeam.Text) Then FSteelBeamSingle = 0 Else FSteelBeamSingle = TxtSteelBeam.Text
-        If Not IsNumeric(TxtMiscLumber.Text) Then FMiscLumberSingle = 0 Else FMiscLumberSingle = TxtMiscLumber.Text
-        If Not IsNumeric(TxtDeckLabor.Text) Then FrDeckLaborSingle = 0 Else FrDeckLaborSingle = TxtDeckLabor.Text
+        If Not IsNumeric(TxtNewSlab.Text) Then FrNewSlab = 0 Else FrNewSlab = TxtNewSlab.Text
+        If Not IsNumeric(TxtNewStoop.Text) Then FrNewStoop = 0 Else FrNewStoop = TxtNewStoop.Text
+        If Not IsNumeric(TxtNewSonotube.Text) Then FrNewSonotube = 0 Else FrNewSonotube = TxtNewSonotube.Text
+        If Not IsNumeric(TxtNewTooth.Text) Then FrNewTooth = 0 Else FrNewTooth = TxtNewTooth.Text
+        If Not IsNumeric(TxtFramingLabor.Text) Then FrFramingLabor = 0 Else FrFramingLabor = TxtFramingLabor.Text
+        If Not IsNumeric(TxtFramingLumber.Text) Then FrFramingMaterial = 0 Else FrFramingMaterial = TxtFramingLumber.Text
+        If Not IsNumeric(TxtTrusses.Text) Then FTrusses = 0 Else FTrusses = TxtTrusses.Text
+        If Not IsNumeric(TxtSteelBeam.Text) Then FSteelBeam = 0 Else FSteelBeam = TxtSteelBeam.Text
+        If Not IsNumeric(TxtMiscLumber.Text) Then FMiscLumber = 0 Else FMiscLumber = TxtMiscLumber.Text
+        If Not IsNumeric(TxtDeckLabor.Text) Then FrDeckLabor = 0 Else FrDeckLabor = TxtDeckLabor.Text
 
-        If Not IsNumeric(TxtDeckLumber.Text) Then FDeckMaterialSingle = 0 Else FDeckMaterialSingle = TxtDeckLumber.Text
-        If Not IsNumeric(TxtReplaceIntStairs.Text) Then FReplaceIntStairsSingle = 0 Else FReplaceIntStairsSingle = TxtReplaceIntStairs.Text
-        If Not IsNumeric(TxtReplacementWindows.Text) Then FReplacementWindowsSingle = 0 Else FReplacementWindowsSingle = TxtReplacementWindows.Text
-        If Not IsNumeric(TxtNewWindows.Text) Then FrNewWindowsSingle = 0 Else FrNewWindowsSingle = TxtNewWindows.Text
-        If Not IsNumeric(TxtExtDoors.Text) Then FExtDoorsSingle = 0 Else FExtDoorsSingle = TxtExtDoors.Text
-        If Not IsNumeric(TxtGarageDoors.Text) Then FrGarageDoorsSingle = 0 Else FrGarageDoorsSingle = TxtGarageDoors.Text
+        If Not IsNumeric(TxtDeckLumber.Text) Then FDeckMaterial = 0 Else FDeckMaterial = TxtDeckLumber.Text
+        If Not IsNumeric(TxtReplaceIntStairs.Text) Then FReplaceIntStairs = 0 Else FReplaceIntStairs = TxtReplaceIntStairs.Text
+        If Not IsNumeric(TxtReplacementWindows.Text) Then FReplacementWindows = 0 Else FReplacementWindows = TxtReplacementWindows.Text
+        If Not IsNumeric(TxtNewWindows.Text) Then FrNewWindows = 0 Else FrNewWindows = TxtNewWindows.Text
+        If Not IsNumeric(TxtExtDoors.Text) Then FExtDoors = 0 Else FExtDoors = TxtExtDoors.Text
+        If Not IsNumeric(TxtGarageDoors.Text) Then FrGarageDoors = 0 Else FrGarageDoors = TxtGarageDoors.Text
 
 
         ' The sum has twenty-six terms. Leaving one out of this expression drops that input from
         ' the estimate without any error.
-        tFoundationFrame = FExistFootingSingle + FExistWallsSingle + FExistWalls2Single + FCapExistSlabSingle + FWaterProofSingle + _
-            FSumpPumpSingle + FCutOpeningSingle + FExistStoopRepairSingle + FrNewFootingSingle + FrNewWallsSingle + FrNewSlabSingle + _
-            FrNewStoopSingle + FrNewSonotubeSingle + FrNewToothSingle + FrFramingLaborSingle + FrFramingMaterialSingle + FTrussesSingle + _
-            FSteelBeamSingle + FMiscLumberSingle + FrDeckLaborSingle + FDeckMaterialSingle + FReplaceIntStairsSingle + FReplacementWindowsSingle + _
-            FrNewWindowsSingle + FExtDoorsSingle + FrGarageDoorsSingle
+        tFoundationFrame = FExistFooting + FExistWalls + FExistSlab + FCapExistSlab + FWaterProof + _
+            FSumpPump + FCutOpening + FExistStoopRepair + FrNewFooting + FrNewWalls + FrNewSlab + _
+            FrNewStoop + FrNewSonotube + FrNewTooth + FrFramingLabor + FrFramingMaterial + FTrusses + _
+            FSteelBeam + FMiscLumber + FrDeckLabor + FDeckMaterial + FReplaceIntStairs + FReplacementWindows + _
+            FrNewWindows + FExtDoors + FrGarageDoors
 
         TxtTotalFoundation.Text = Format(tFoundationFrame, "Currency")
 
@@ -229,43 +229,43 @@ Partial Public Class Frm3HardCost
     ''' Roof and siding section. The result goes to tRoofSiding.
     ''' </summary>
     Private Sub RoofCalc()
-        Dim RMainRoofMaterialSingle As Decimal
-        Dim RMainRoofLaborSingle As Decimal
-        Dim RRemoveOldRoofSingle As Decimal
-        Dim RRemoveOldGutterSingle As Decimal
-        Dim RRoofDeckRepairsSingle As Decimal
+        Dim RMainRoofMaterial As Decimal
+        Dim RMainRoofLabor As Decimal
+        Dim RRemoveOldRoof As Decimal
+        Dim RRemoveOldGutter As Decimal
+        Dim RRoofDeckRepairs As Decimal
 
-        Dim RNewGutterSingle As Decimal
-        Dim SSidingMaterialSingle As Decimal
-        Dim SSidingLaborSingle As Decimal
-        Dim SRemoveOldSidingSingle As Decimal
+        Dim RNewGutter As Decimal
+        Dim SSidingMaterial As Decimal
+        Dim SSidingLabor As Decimal
+        Dim SRemoveOldSiding As Decimal
         Dim SReplaceExistShutters As Decimal
 
-        Dim SUnderInsulationSingle As Decimal
+        Dim SUnderInsulation As Decimal
 
 
         ' Roof items are parsed first and siding items second. Both groups feed the same total.
-        If Not IsNumeric(TxtRoofMaterial.Text) Then RMainRoofMaterialSingle = 0 Else RMainRoofMaterialSingle = TxtRoofMaterial.Text
-        If Not IsNumeric(TxtRoofLabor.Text) Then RMainRoofLaborSingle = 0 Else RMainRoofLaborSingle = TxtRoofLabor.Text
-        If Not IsNumeric(TxtRemoveOldRoof.Text) Then RRemoveOldRoofSingle = 0 Else RRemoveOldRoofSingle = TxtRemoveOldRoof.Text
-        If Not IsNumeric(TxtRemoveOldGutter.Text) Then RRemoveOldGutterSingle = 0 Else RRemoveOldGutterSingle = TxtRemoveOldGutter.Text
-        If Not IsNumeric(TxtRoofDeckRepairs.Text) Then RRoofDeckRepairsSingle = 0 Else RRoofDeckRepairsSingle = TxtRoofDeckRepairs.Text
-        If Not IsNumeric(TxtNewGutter.Text) Then RNewGutterSingle = 0 Else RNewGutterSingle = TxtNewGutter.Text
+        If Not IsNumeric(TxtRoofMaterial.Text) Then RMainRoofMaterial = 0 Else RMainRoofMaterial = TxtRoofMaterial.Text
+        If Not IsNumeric(TxtRoofLabor.Text) Then RMainRoofLabor = 0 Else RMainRoofLabor = TxtRoofLabor.Text
+        If Not IsNumeric(TxtRemoveOldRoof.Text) Then RRemoveOldRoof = 0 Else RRemoveOldRoof = TxtRemoveOldRoof.Text
+        If Not IsNumeric(TxtRemoveOldGutter.Text) Then RRemoveOldGutter = 0 Else RRemoveOldGutter = TxtRemoveOldGutter.Text
+        If Not IsNumeric(TxtRoofDeckRepairs.Text) Then RRoofDeckRepairs = 0 Else RRoofDeckRepairs = TxtRoofDeckRepairs.Text
+        If Not IsNumeric(TxtNewGutter.Text) Then RNewGutter = 0 Else RNewGutter = TxtNewGutter.Text
 
-        If Not IsNumeric(TxtSidingMaterial.Text) Then SSidingMaterialSingle = 0 Else SSidingMaterialSingle = TxtSidingMaterial.Text
-        If Not IsNumeric(TxtSidingLabor.Text) Then SSidingLaborSingle = 0 Else SSidingLaborSingle = TxtSidingLabor.Text
-        If Not IsNumeric(TxtRemoveOldSiding.Text) Then SRemoveOldSidingSingle = 0 Else SRemoveOldSidingSingle = TxtRemoveOldSiding.Text
+        If Not IsNumeric(TxtSidingMaterial.Text) Then SSidingMaterial = 0 Else SSidingMaterial = TxtSidingMaterial.Text
+        If Not IsNumeric(TxtSidingLabor.Text) Then SSidingLabor = 0 Else SSidingLabor = TxtSidingLabor.Text
+        If Not IsNumeric(TxtRemoveOldSiding.Text) Then SRemoveOldSiding = 0 Else SRemoveOldSiding = TxtRemoveOldSiding.Text
         If Not IsNumeric(TxtReplaceExistShutters.Text) Then SReplaceExistShutters = 0 Else SReplaceExistShutters = TxtReplaceExistShutters.Text
         ' Under-siding insulation is counted here in roof and siding. It is not part of the
         ' insulation and sheetrock section.
-        If Not IsNumeric(TxtUnderInsulation.Text) Then SUnderInsulationSingle = 0 Else SUnderInsulationSingle = TxtUnderInsulation.Text
+        If Not IsNumeric(TxtUnderInsulation.Text) Then SUnderInsulation = 0 Else SUnderInsulation = TxtUnderInsulation.Text
 
         ' The terms follow the roof and then siding grouping. Their order does not change the sum
         ' in any meaningful way.
-        tRoofSiding = RMainRoofMaterialSingle + RMainRoofLaborSingle + RRemoveOldRoofSingle + _
-            RRoofDeckRepairsSingle + RRemoveOldGutterSingle + RNewGutterSingle + _
-            SSidingMaterialSingle + SSidingLaborSingle + SRemoveOldSidingSingle + _
-            SReplaceExistShutters + SUnderInsulationSingle
+        tRoofSiding = RMainRoofMaterial + RMainRoofLabor + RRemoveOldRoof + _
+            RRoofDeckRepairs + RRemoveOldGutter + RNewGutter + _
+            SSidingMaterial + SSidingLabor + SRemoveOldSiding + _
+            SReplaceExistShutters + SUnderInsulation
 
         ' The displayed value is rounded for display only. tRoofSiding keeps the unrounded amount
         ' that goes into the grand total.
@@ -279,56 +279,54 @@ Partial Public Class Frm3HardCost
     ''' result goes to tMechanicals.
     ''' </summary>
     Private Sub MechanicalsCalc()
-        Dim AACchaseSingle As Decimal
-        Dim AACcompleteSingle As Decimal
-        Dim AACroughSingle As Decimal
+        Dim AACchase As Decimal
+        Dim AACcomplete As Decimal
+        Dim AACrough As Decimal
 
-        Dim BaseBoardReplaceSingle As Decimal
-        Dim ChimneyLinerSingle As Decimal
-        Dim EleFloorHeatSingle As Decimal
-        Dim ElePanelReplaceSingle As Decimal
-        Dim EleServiceReplaceSingle As Decimal
+        Dim BaseBoardReplace As Decimal
+        Dim ChimneyLiner As Decimal
+        Dim EleFloorHeat As Decimal
+        Dim ElePanelReplace As Decimal
+        Dim EleServiceReplace As Decimal
 
-        Dim FixturesSingle As Decimal
-        Dim FurnaceReplaceSingle As Decimal
-        Dim FurnaceRepairSingle As Decimal
-        Dim WaterMeterSingle As Decimal
-        Dim ReplaceDamagedPipesSingle As Decimal
+        Dim Fixtures As Decimal
+        Dim FurnaceReplace As Decimal
+        Dim FurnaceRepair As Decimal
+        Dim WaterMeter As Decimal
+        Dim ReplaceDamagedPipes As Decimal
 
-        Dim ReplaceDamagedWasteSingle As Decimal
-        Dim WellPumpSingle As Decimal
-        Dim WellTankSingle As Decimal
-        Dim ChimneyReplaceSingle As Decimal
-        Dim ReplaceGasSingle As Decimal
-        Dim NewHeatLinesSingle As Decimal
-        Dim ReplaceWiringSingle As Decimal
+        Dim ReplaceDamagedWaste As Decimal
+        Dim WellPump As Decimal
+        Dim WellTank As Decimal
+        Dim ChimneyReplace As Decimal
+        Dim ReplaceGas As Decimal
+        Dim NewHeatLines As Decimal
+        Dim ReplaceWiring As Decimal
 
-        If Not IsNumeric(TxtWaterMeter.Text) Then WaterMeterSingle = 0 Else WaterMeterSingle = TxtWaterMeter.Text
-        If Not IsNumeric(TxtFixtures.Text) Then FixturesSingle = 0 Else FixturesSingle = TxtFixtures.Text
-        If Not IsNumeric(TxtWellPump.Text) Then WellPumpSingle = 0 Else WellPumpSingle = TxtWellPump.Text
-        If Not IsNumeric(TxtWellTank.Text) Then WellTankSingle = 0 Else WellTankSingle = TxtWellTank.Text
-        If Not IsNumeric(TxtReplaceDamagedPipes.Text) Then ReplaceDamagedPipesSingle = 0 Else ReplaceDamagedPipesSingle = TxtReplaceDamagedPipes.Text
-        ' TxtReplaceDamagesWaste is the name of the form control. It feeds
-        ' ReplaceDamagedWasteSingle despite the different spelling.
-        If Not IsNumeric(TxtReplaceDamagesWaste.Text) Then ReplaceDamagedWasteSingle = 0 Else ReplaceDamagedWasteSingle = TxtReplaceDamagesWaste.Text
-        If Not IsNumeric(TxtReplaceGas.Text) Then ReplaceGasSingle = 0 Else ReplaceGasSingle = TxtReplaceGas.Text
-        If Not IsNumeric(TxtACrough.Text) Then AACroughSingle = 0 Else AACroughSingle = TxtACrough.Text
-        If Not IsNumeric(TxtACcomplete.Text) Then AACcompleteSingle = 0 Else AACcompleteSingle = TxtACcomplete.Text
-        If Not IsNumeric(TxtACChase.Text) Then AACchaseSingle = 0 Else AACchaseSingle = TxtACChase.Text
-        If Not IsNumeric(TxtFurnaceReplace.Text) Then FurnaceReplaceSingle = 0 Else FurnaceReplaceSingle = TxtFurnaceReplace.Text
-        If Not IsNumeric(TxtFurnaceRepair.Text) Then FurnaceRepairSingle = 0 Else FurnaceRepairSingle = TxtFurnaceRepair.Text
-        If Not IsNumeric(TxtBaseBoardReplace.Text) Then BaseBoardReplaceSingle = 0 Else BaseBoardReplaceSingle = TxtBaseBoardReplace.Text
-        If Not IsNumeric(TxtNewHeatLines.Text) Then NewHeatLinesSingle = 0 Else NewHeatLinesSingle = TxtNewHeatLines.Text
-        If Not IsNumeric(TxtChimneyLiner.Text) Then ChimneyLinerSingle = 0 Else ChimneyLinerSingle = TxtChimneyLiner.Text
-        If Not IsNumeric(TxtChimneyReplace.Text) Then ChimneyReplaceSingle = 0 Else ChimneyReplaceSingle = TxtChimneyReplace.Text
-        If Not IsNumeric(TxtEleServiceReplace.Text) Then EleServiceReplaceSingle = 0 Else EleServiceReplaceSingle = TxtEleServiceReplace.Text
-        If Not IsNumeric(TxtElePanelReplace.Text) Then ElePanelReplaceSingle = 0 Else ElePanelReplaceSingle = TxtElePanelReplace.Text
-        If Not IsNumeric(TxtRemoveReplaceWiring.Text) Then ReplaceWiringSingle = 0 Else ReplaceWiringSingle = TxtRemoveReplaceWiring.Text
-        If Not IsNumeric(TxtEleFloorHeat.Text) Then EleFloorHeatSingle = 0 Else EleFloorHeatSingle = TxtEleFloorHeat.Text
+        If Not IsNumeric(TxtWaterMeter.Text) Then WaterMeter = 0 Else WaterMeter = TxtWaterMeter.Text
+        If Not IsNumeric(TxtFixtures.Text) Then Fixtures = 0 Else Fixtures = TxtFixtures.Text
+        If Not IsNumeric(TxtWellPump.Text) Then WellPump = 0 Else WellPump = TxtWellPump.Text
+        If Not IsNumeric(TxtWellTank.Text) Then WellTank = 0 Else WellTank = TxtWellTank.Text
+        If Not IsNumeric(TxtReplaceDamagedPipes.Text) Then ReplaceDamagedPipes = 0 Else ReplaceDamagedPipes = TxtReplaceDamagedPipes.Text
+        If Not IsNumeric(TxtReplaceDamagedWaste.Text) Then ReplaceDamagedWaste = 0 Else ReplaceDamagedWaste = TxtReplaceDamagedWaste.Text
+        If Not IsNumeric(TxtReplaceGas.Text) Then ReplaceGas = 0 Else ReplaceGas = TxtReplaceGas.Text
+        If Not IsNumeric(TxtACrough.Text) Then AACrough = 0 Else AACrough = TxtACrough.Text
+        If Not IsNumeric(TxtACcomplete.Text) Then AACcomplete = 0 Else AACcomplete = TxtACcomplete.Text
+        If Not IsNumeric(TxtACChase.Text) Then AACchase = 0 Else AACchase = TxtACChase.Text
+        If Not IsNumeric(TxtFurnaceReplace.Text) Then FurnaceReplace = 0 Else FurnaceReplace = TxtFurnaceReplace.Text
+        If Not IsNumeric(TxtFurnaceRepair.Text) Then FurnaceRepair = 0 Else FurnaceRepair = TxtFurnaceRepair.Text
+        If Not IsNumeric(TxtBaseBoardReplace.Text) Then BaseBoardReplace = 0 Else BaseBoardReplace = TxtBaseBoardReplace.Text
+        If Not IsNumeric(TxtNewHeatLines.Text) Then NewHeatLines = 0 Else NewHeatLines = TxtNewHeatLines.Text
+        If Not IsNumeric(TxtChimneyLiner.Text) Then ChimneyLiner = 0 Else ChimneyLiner = TxtChimneyLiner.Text
+        If Not IsNumeric(TxtChimneyReplace.Text) Then ChimneyReplace = 0 Else ChimneyReplace = TxtChimneyReplace.Text
+        If Not IsNumeric(TxtEleServiceReplace.Text) Then EleServiceReplace = 0 Else EleServiceReplace = TxtEleServiceReplace.Text
+        If Not IsNumeric(TxtElePanelReplace.Text) Then ElePanelReplace = 0 Else ElePanelReplace = TxtElePanelReplace.Text
+        If Not IsNumeric(TxtRemoveReplaceWiring.Text) Then ReplaceWiring = 0 Else ReplaceWiring = TxtRemoveReplaceWiring.Text
+        If Not IsNumeric(TxtEleFloorHeat.Text) Then EleFloorHeat = 0 Else EleFloorHeat = TxtEleFloorHeat.Text
 
         ' This line holds all twenty mechanical inputs. Adding a new field means adding it here as
         ' well as parsing it above.
-        tMechanicals = WaterMeterSingle + FixturesSingle + WellPumpSingle + WellTankSingle + ReplaceDamagedPipesSingle + ReplaceDamagedWasteSingle + ReplaceGasSingle + AACroughSingle + AACcompleteSingle + AACchaseSingle + FurnaceReplaceSingle + FurnaceRepairSingle + BaseBoardReplaceSingle + NewHeatLinesSingle + ChimneyLinerSingle + ChimneyReplaceSingle + EleServiceReplaceSingle + ElePanelReplaceSingle + ReplaceWiringSingle + EleFloorHeatSingle
+        tMechanicals = WaterMeter + Fixtures + WellPump + WellTank + ReplaceDamagedPipes + ReplaceDamagedWaste + ReplaceGas + AACrough + AACcomplete + AACchase + FurnaceReplace + FurnaceRepair + BaseBoardReplace + NewHeatLines + ChimneyLiner + ChimneyReplace + EleServiceReplace + ElePanelReplace + ReplaceWiring + EleFloorHeat
 
         TxtTotalMechanicals.Text = Format(tMechanicals, "Currency")
 
@@ -339,28 +337,28 @@ Partial Public Class Frm3HardCost
     ''' Insulation and sheetrock section. The result goes to tInsulationSheetrock.
     ''' </summary>
     Private Sub InsulationCalc()
-        Dim IFireCaulkSingle As Decimal
-        Dim IInsulationLaborSingle As Decimal
+        Dim IFireCaulk As Decimal
+        Dim IInsulationLabor As Decimal
 
-        Dim IInsulationFiberglassSingle As Decimal
-        Dim IInsulationFoamSingle As Decimal
+        Dim IInsulationFiberglass As Decimal
+        Dim IInsulationFoam As Decimal
 
-        Dim SSheetrockLabSingle As Decimal
-        Dim SSheetrockMatSingle As Decimal
-        Dim STapeNspackelSingle As Decimal
+        Dim SSheetrockLab As Decimal
+        Dim SSheetrockMat As Decimal
+        Dim STapeNspackel As Decimal
 
-        If Not IsNumeric(TxtInsulationLabor.Text) Then IInsulationLaborSingle = 0 Else IInsulationLaborSingle = TxtInsulationLabor.Text
-        If Not IsNumeric(TxtInsulationFiberglass.Text) Then IInsulationFiberglassSingle = 0 Else IInsulationFiberglassSingle = TxtInsulationFiberglass.Text
-        If Not IsNumeric(TxtInsulationFoam.Text) Then IInsulationFoamSingle = 0 Else IInsulationFoamSingle = TxtInsulationFoam.Text
-        If Not IsNumeric(TxtFireCaulk.Text) Then IFireCaulkSingle = 0 Else IFireCaulkSingle = TxtFireCaulk.Text
-        If Not IsNumeric(TxtSheetrockMat.Text) Then SSheetrockMatSingle = 0 Else SSheetrockMatSingle = TxtSheetrockMat.Text
-        If Not IsNumeric(TxtSheetrockLab.Text) Then SSheetrockLabSingle = 0 Else SSheetrockLabSingle = TxtSheetrockLab.Text
-        If Not IsNumeric(TxtTapeNspackel.Text) Then STapeNspackelSingle = 0 Else STapeNspackelSingle = TxtTapeNspackel.Text
+        If Not IsNumeric(TxtInsulationLabor.Text) Then IInsulationLabor = 0 Else IInsulationLabor = TxtInsulationLabor.Text
+        If Not IsNumeric(TxtInsulationFiberglass.Text) Then IInsulationFiberglass = 0 Else IInsulationFiberglass = TxtInsulationFiberglass.Text
+        If Not IsNumeric(TxtInsulationFoam.Text) Then IInsulationFoam = 0 Else IInsulationFoam = TxtInsulationFoam.Text
+        If Not IsNumeric(TxtFireCaulk.Text) Then IFireCaulk = 0 Else IFireCaulk = TxtFireCaulk.Text
+        If Not IsNumeric(TxtSheetrockMat.Text) Then SSheetrockMat = 0 Else SSheetrockMat = TxtSheetrockMat.Text
+        If Not IsNumeric(TxtSheetrockLab.Text) Then SSheetrockLab = 0 Else SSheetrockLab = TxtSheetrockLab.Text
+        If Not IsNumeric(TxtTapeNspackel.Text) Then STapeNspackel = 0 Else STapeNspackel = TxtTapeNspackel.Text
 
         ' There are seven terms: four insulation items followed by three sheetrock items. All
         ' seven default to zero when their box is blank.
-        tInsulationSheetrock = IInsulationLaborSingle + IInsulationFiberglassSingle + IInsulationFoamSingle + IFireCaulkSingle _
-        + SSheetrockMatSingle + SSheetrockLabSingle + STapeNspackelSingle
+        tInsulationSheetrock = IInsulationLabor + IInsulationFiberglass + IInsulationFoam + IFireCaulk _
+        + SSheetrockMat + SSheetrockLab + STapeNspackel
 
         ' This is the last section shown on this form. Its total also reaches HardCostTotal
         ' through CalculateHardCost and is not stored anywhere else here.

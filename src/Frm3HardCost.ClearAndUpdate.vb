@@ -3,10 +3,9 @@ Partial Public Class Frm3HardCost
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Blanks every amount box on this form and unchecks the site-check boxes. The blank boxes
-    ''' cannot be converted by UpdateHardCost, so each must be refilled with a number, such as 0,
-    ''' before saving again. The customer and project selection and the data tables are left as they
-    ''' are.
+    ''' Blanks every amount box on this form and unchecks the site-check boxes. UpdateHardCost
+    ''' saves a blank box as 0. The customer and project selection and the data tables are left as
+    ''' they are.
     ''' </summary>
     Public Sub Clear()
         Me.TxtDEle.Text = ""
@@ -99,7 +98,7 @@ Partial Public Class Frm3HardCost
         Me.TxtWellPump.Text = ""
         Me.TxtWellTank.Text = ""
         Me.TxtReplaceDamagedPipes.Text = ""
-        Me.TxtReplaceDamagesWaste.Text = ""
+        Me.TxtReplaceDamagedWaste.Text = ""
         Me.TxtReplaceGas.Text = ""
         Me.TxtFurnaceReplace.Text = ""
         Me.TxtFurnaceRepair.Text = ""
@@ -179,7 +178,7 @@ Partial Public Class Frm3HardCost
         Dim DRemoveEle As Decimal = Amount(Me.TxtDRemoveEle)
         Dim DRemoveGas As Decimal = Amount(Me.TxtDRemoveGas)
         Dim DRemovePlumbLines As Decimal = Amount(Me.TxtDPlumbLines)
-        Dim DRemveCabs As Decimal = Amount(Me.TxtDCabs)
+        Dim DRemoveCabs As Decimal = Amount(Me.TxtDCabs)
         Dim DRemoveFlooring As Decimal = Amount(Me.TxtDFlooring)
         Dim DRemoveMisc As Decimal = Amount(Me.TxtDMiscLabor)
         Dim DRemoveCeramic As Decimal = Amount(Me.TxtDCeramic)
@@ -278,7 +277,7 @@ Partial Public Class Frm3HardCost
         ' Arguments are positional and must follow this method's parameter order, not the form's
         ' layout. TotalDemo comes after the nine site-check flags rather than after the dumpster
         ' amount. TotalFoundation closes the decks, windows and doors group.
-        MainForm.HardCostTableAdapter.UpdateHardCost(CustName, CustProject, DEle, DRemoveEle, DRemoveGas, DRemovePlumbLines, DRemveCabs, DRemoveFlooring, DRemoveMisc, DRemoveCeramic, DRemoveSheetrock, DRemoveFraming, DRemoveFoundation, DRemoveLand, DRemoveAux, DRemoveDumpster, CallDig, DRoadOpen, DPhone, DEleDsCon, DWater, DSept, DBuild, DPropLine, DWetland,
+        MainForm.HardCostTableAdapter.UpdateHardCost(CustName, CustProject, DEle, DRemoveEle, DRemoveGas, DRemovePlumbLines, DRemoveCabs, DRemoveFlooring, DRemoveMisc, DRemoveCeramic, DRemoveSheetrock, DRemoveFraming, DRemoveFoundation, DRemoveLand, DRemoveAux, DRemoveDumpster, CallDig, DRoadOpen, DPhone, DEleDsCon, DWater, DSept, DBuild, DPropLine, DWetland,
                                                     TotalDemo, ETree, EExcav, ESlab, EBack, EFDrain, EWaterProof, ESonotubes, ERemoveTank, EEleTrench, EWaterTrench, EGasTrench, EExpandSep, EDrive, EReplaceWater, EReplaceSep, 'Finish Demo MainForm.
                                                     LandRepairs, LPlantings, LPavers, LWalls, LFeatures, TLExcavation, 'Excavation
                                                     FExistFooting, FexistWalls, FexistSlab, FCapSlab, FWaterProof, FSump, FCutOpen, FExistStoop, 'Exist Foundation
@@ -297,7 +296,7 @@ Partial Public Class Frm3HardCost
         Dim WellPump As Decimal = Amount(Me.TxtWellPump)
         Dim WellTank As Decimal = Amount(Me.TxtWellTank)
         Dim ReplaceDPipes As Decimal = Amount(Me.TxtReplaceDamagedPipes)
-        Dim ReplaceDWastes As Decimal = Amount(Me.TxtReplaceDamagesWaste)
+        Dim ReplaceDWastes As Decimal = Amount(Me.TxtReplaceDamagedWaste)
         Dim ReplaceGas As Decimal = Amount(Me.TxtReplaceGas)
 
         'Heat AC

@@ -214,7 +214,7 @@ Partial Class Frm3HardCost
         Me.Label87 = New System.Windows.Forms.Label()
         Me.GroupBox8 = New System.Windows.Forms.GroupBox()
         Me.TxtReplaceGas = New System.Windows.Forms.TextBox()
-        Me.TxtReplaceDamagesWaste = New System.Windows.Forms.TextBox()
+        Me.TxtReplaceDamagedWaste = New System.Windows.Forms.TextBox()
         Me.TxtReplaceDamagedPipes = New System.Windows.Forms.TextBox()
         Me.TxtWellTank = New System.Windows.Forms.TextBox()
         Me.TxtWellPump = New System.Windows.Forms.TextBox()
@@ -2305,7 +2305,7 @@ Partial Class Frm3HardCost
         'GroupBox8
         '
         Me.GroupBox8.Controls.Add(Me.TxtReplaceGas)
-        Me.GroupBox8.Controls.Add(Me.TxtReplaceDamagesWaste)
+        Me.GroupBox8.Controls.Add(Me.TxtReplaceDamagedWaste)
         Me.GroupBox8.Controls.Add(Me.TxtReplaceDamagedPipes)
         Me.GroupBox8.Controls.Add(Me.TxtWellTank)
         Me.GroupBox8.Controls.Add(Me.TxtWellPump)
@@ -2332,12 +2332,12 @@ Partial Class Frm3HardCost
         Me.TxtReplaceGas.Size = New System.Drawing.Size(66, 20)
         Me.TxtReplaceGas.TabIndex = 28
         '
-        'TxtReplaceDamagesWaste
+        'TxtReplaceDamagedWaste
         '
-        Me.TxtReplaceDamagesWaste.Location = New System.Drawing.Point(166, 153)
-        Me.TxtReplaceDamagesWaste.Name = "TxtReplaceDamagesWaste"
-        Me.TxtReplaceDamagesWaste.Size = New System.Drawing.Size(66, 20)
-        Me.TxtReplaceDamagesWaste.TabIndex = 27
+        Me.TxtReplaceDamagedWaste.Location = New System.Drawing.Point(166, 153)
+        Me.TxtReplaceDamagedWaste.Name = "TxtReplaceDamagedWaste"
+        Me.TxtReplaceDamagedWaste.Size = New System.Drawing.Size(66, 20)
+        Me.TxtReplaceDamagedWaste.TabIndex = 27
         '
         'TxtReplaceDamagedPipes
         '

@@ -128,7 +128,7 @@ Partial Public Class Frm3HardCost
         TxtWellPump.Text = Format$(MainForm.DataSet1.HardCostTwo(0).pWellPump, "Currency")
         TxtWellTank.Text = Format$(MainForm.DataSet1.HardCostTwo(0).pWellTank, "Currency")
         TxtReplaceDamagedPipes.Text = Format$(MainForm.DataSet1.HardCostTwo(0).pReplaceFrozenPipes, "Currency")
-        TxtReplaceDamagesWaste.Text = Format$(MainForm.DataSet1.HardCostTwo(0).pReplaceDamagedWaste, "Currency")
+        TxtReplaceDamagedWaste.Text = Format$(MainForm.DataSet1.HardCostTwo(0).pReplaceDamagedWaste, "Currency")
         TxtReplaceGas.Text = Format$(MainForm.DataSet1.HardCostTwo(0).pReplaceGas, "Currency")
         TxtFurnaceReplace.Text = Format$(MainForm.DataSet1.HardCostTwo(0).heatFurnaceReplace, "Currency")
         TxtFurnaceRepair.Text = Format$(MainForm.DataSet1.HardCostTwo(0).heatFurnaceRepair, "Currency")

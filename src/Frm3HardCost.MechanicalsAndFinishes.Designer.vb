@@ -12,7 +12,7 @@ Partial Class Frm3HardCost
     Friend WithEvents TxtFurnaceRepair As System.Windows.Forms.TextBox
     Friend WithEvents TxtFurnaceReplace As System.Windows.Forms.TextBox
     Friend WithEvents TxtReplaceGas As System.Windows.Forms.TextBox
-    Friend WithEvents TxtReplaceDamagesWaste As System.Windows.Forms.TextBox
+    Friend WithEvents TxtReplaceDamagedWaste As System.Windows.Forms.TextBox
     Friend WithEvents TxtReplaceDamagedPipes As System.Windows.Forms.TextBox
     Friend WithEvents TxtWellTank As System.Windows.Forms.TextBox
     Friend WithEvents TxtWellPump As System.Windows.Forms.TextBox

@@ -829,10 +829,10 @@ Public Class FrmNewCustProj2
         Else
             NewHardCostTwo.pReplaceFrozenPipes = CDec(FormHardCost.TxtReplaceDamagedPipes.Text)
         End If
-        If IsNumeric(FormHardCost.TxtReplaceDamagesWaste.Text) = False Then
+        If IsNumeric(FormHardCost.TxtReplaceDamagedWaste.Text) = False Then
             NewHardCostTwo.pReplaceDamagedWaste = 0
         Else
-            NewHardCostTwo.pReplaceDamagedWaste = CDec(FormHardCost.TxtReplaceDamagesWaste.Text)
+            NewHardCostTwo.pReplaceDamagedWaste = CDec(FormHardCost.TxtReplaceDamagedWaste.Text)
         End If
         If IsNumeric(FormHardCost.TxtReplaceGas.Text) = False Then
             NewHardCostTwo.pReplaceGas = 0

@@ -178,11 +178,8 @@ Public Class Frm1SoftCost
             PropTax = CDec(TxtPropTax.Text)
         End If
 
-        Dim TotSoftCost As Decimal
-
-        TotSoftCost = Legal + TitleIns + BuildRisk + TitleXfr + Record + Arch + BuildPermit + Engineering + Surveying + HomeInsp + LoanOrigin + BankLegal + MrtgTax + ProjectInt + AppraisalFee + RealEstate _
+        MainForm.SoftCostTotal = Legal + TitleIns + BuildRisk + TitleXfr + Record + Arch + BuildPermit + Engineering + Surveying + HomeInsp + LoanOrigin + BankLegal + MrtgTax + ProjectInt + AppraisalFee + RealEstate _
             + LegalFeeSell + XferTaxSell + StagingCost + Liability + WorkersComp + Utility + PropTax + Concessions
-        MainForm.SoftCostTotal = TotSoftCost
     End Sub
     ''' <summary>
     ''' Empties every input box. The next Calculate then gives 0, but MainForm.SoftCostTotal keeps

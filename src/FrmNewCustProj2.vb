@@ -44,12 +44,11 @@ Public Class FrmNewCustProj2
         ' chosen, and it is set again after each add. Every copy of the string must stay
         ' identical.
         CboChooseCustomer.Text = "Select Customer Name"
-        Dim J As New Integer
 
-        For I = J To MainForm.DataSet1.CustName.Count - 1
+        For I = 0 To MainForm.DataSet1.CustName.Count - 1
             ' CStr throws on a null CustomerName, so every CustName row needs a name for this loop
-            ' and the ones in BtnAddCust_Click and TxtCust_Enter. J is a new Integer, so 0. With
-            ' no rows the loop does not run and the combo shows only its placeholder.
+            ' and the ones in BtnAddCust_Click and TxtCust_Enter. With no rows the loop does not
+            ' run and the combo shows only its placeholder.
             B = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
             CboChooseCustomer.Items.Add(B)
         Next I
@@ -65,10 +64,8 @@ Public Class FrmNewCustProj2
 
         LBCustomers.Items.Clear()
 
-        Dim L As New Integer
-
-        ' L is a new Integer, so 0, and the loop covers every CustName row in table order.
-        For I = L To MainForm.DataSet1.CustName.Count - 1
+        ' The loop covers every CustName row in table order.
+        For I = 0 To MainForm.DataSet1.CustName.Count - 1
             A = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
             LBCustomers.Items.Add(A)
         Next I
@@ -134,9 +131,8 @@ Public Class FrmNewCustProj2
         MainForm.CustNameTableAdapter.Fill(MainForm.DataSet1.CustName)
         CboChooseCustomer.Items.Clear()
         CboChooseCustomer.Text = "Select Customer Name"
-        Dim J As New Integer
 
-        For I = J To MainForm.DataSet1.CustName.Count - 1
+        For I = 0 To MainForm.DataSet1.CustName.Count - 1
             B = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
             CboChooseCustomer.Items.Add(B)
         Next I
@@ -219,7 +215,7 @@ Public Class FrmNewCustProj2
         NewCustInfo.CustomerJob = TxtProj.Text
         ' RecordDate holds text in the current culture's short date form, not a date value. Rows
         ' saved under different regional settings hold differently ordered dates.
-        NewCustInfo.RecordDate = Date.Today.ToShortDateString.ToString
+        NewCustInfo.RecordDate = Date.Today.ToShortDateString
         ' Every figure in this handler follows the same rule. Text that IsNumeric rejects,
         ' including an empty box, is saved as 0; anything else goes through CDec. For example
         ' "12.5" is saved as 12.5, "-300" as -300, and "abc" or "" as 0. "1E30" passes IsNumeric
@@ -1170,7 +1166,7 @@ Public Class FrmNewCustProj2
 
         Dim A As String
 
-        Dim I As New Integer
+        Dim I As Integer
 
         For I = 0 To MainForm.DataSet1.CustName.Count - 1
             A = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
@@ -1200,9 +1196,8 @@ Public Class FrmNewCustProj2
             Dim A As String
             Dim I As Integer
             ListBox2.Items.Clear()
-            Dim J As New Integer
 
-            For I = J To MainForm.DataSet1.CustInfo.Count - 1
+            For I = 0 To MainForm.DataSet1.CustInfo.Count - 1
                 A = CStr(MainForm.DataSet1.CustInfo.Rows(I)("CustomerJob"))
                 ListBox2.Items.Add(A)
             Next I
@@ -1226,9 +1221,8 @@ Public Class FrmNewCustProj2
         Dim A As String
         Dim I As Integer
         ListBox2.Items.Clear()
-        Dim J As New Integer
 
-        For I = J To MainForm.DataSet1.CustInfo.Count - 1
+        For I = 0 To MainForm.DataSet1.CustInfo.Count - 1
             A = CStr(MainForm.DataSet1.CustInfo.Rows(I)("CustomerJob"))
             ListBox2.Items.Add(A)
         Next I

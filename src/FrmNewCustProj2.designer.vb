@@ -23,7 +23,7 @@ Partial Class FrmNewCustProj2
         Me.CboChooseCustomer = New System.Windows.Forms.ComboBox()
         Me.TxtProj = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.ListBox2 = New System.Windows.Forms.ListBox()
+        Me.LBProjects = New System.Windows.Forms.ListBox()
         Me.LBCustomers = New System.Windows.Forms.ListBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
@@ -124,16 +124,16 @@ Partial Class FrmNewCustProj2
         Me.Label2.TabIndex = 4
         Me.Label2.Text = "Enter New Project"
         '
-        'ListBox2
+        'LBProjects
         '
-        Me.ListBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ListBox2.ForeColor = System.Drawing.Color.Gray
-        Me.ListBox2.FormattingEnabled = True
-        Me.ListBox2.Location = New System.Drawing.Point(398, 33)
-        Me.ListBox2.Name = "ListBox2"
-        Me.ListBox2.SelectionMode = System.Windows.Forms.SelectionMode.None
-        Me.ListBox2.Size = New System.Drawing.Size(109, 197)
-        Me.ListBox2.TabIndex = 24
+        Me.LBProjects.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.LBProjects.ForeColor = System.Drawing.Color.Gray
+        Me.LBProjects.FormattingEnabled = True
+        Me.LBProjects.Location = New System.Drawing.Point(398, 33)
+        Me.LBProjects.Name = "LBProjects"
+        Me.LBProjects.SelectionMode = System.Windows.Forms.SelectionMode.None
+        Me.LBProjects.Size = New System.Drawing.Size(109, 197)
+        Me.LBProjects.TabIndex = 24
         '
         'LBCustomers
         '
@@ -174,7 +174,7 @@ Partial Class FrmNewCustProj2
         Me.Controls.Add(Me.LBCustomers)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.ListBox2)
+        Me.Controls.Add(Me.LBProjects)
         Me.HelpButton = True
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
@@ -200,7 +200,7 @@ Partial Class FrmNewCustProj2
     Friend WithEvents CboChooseCustomer As System.Windows.Forms.ComboBox
     Friend WithEvents TxtProj As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents LBProjects As System.Windows.Forms.ListBox
     Friend WithEvents LBCustomers As System.Windows.Forms.ListBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label

@@ -33,11 +33,11 @@ Public Class FrmNewCustProj2
     Private Sub FrmNewCustProj_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         LBCustomers.Visible = True
-        ListBox2.Visible = True
+        LBProjects.Visible = True
 
         MainForm.CustNameTableAdapter.Fill(MainForm.DataSet1.CustName)
-        Dim A As String
-        Dim B As String
+        Dim ListName As String
+        Dim ComboName As String
         Dim I As Integer
         CboChooseCustomer.Items.Clear()
         ' This placeholder text is tested in BtnAddProject_Click to tell that no customer was
@@ -49,8 +49,8 @@ Public Class FrmNewCustProj2
             ' CStr throws on a null CustomerName, so every CustName row needs a name for this loop
             ' and the ones in BtnAddCust_Click and TxtCust_Enter. With no rows the loop does not
             ' run and the combo shows only its placeholder.
-            B = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
-            CboChooseCustomer.Items.Add(B)
+            ComboName = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
+            CboChooseCustomer.Items.Add(ComboName)
         Next I
         helpLabel = New Label
         helpLabel.Location = New Point(8, 80)
@@ -66,8 +66,8 @@ Public Class FrmNewCustProj2
 
         ' The loop covers every CustName row in table order.
         For I = 0 To MainForm.DataSet1.CustName.Count - 1
-            A = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
-            LBCustomers.Items.Add(A)
+            ListName = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
+            LBCustomers.Items.Add(ListName)
         Next I
 
     End Sub
@@ -81,8 +81,8 @@ Public Class FrmNewCustProj2
     ''' </summary>
     Private Sub BtnAddCust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddCust.Click
         Dim I As Integer
-        Dim B As String
-        Dim C As String
+        Dim ComboName As String
+        Dim NewName As String
 
         ' Focus leaves TxtCust here so that the TxtCust.Focus() calls further down raise
         ' TxtCust_Enter again. That handler reloads LBCustomers from the database, which is how a
@@ -99,13 +99,13 @@ Public Class FrmNewCustProj2
 
         If TxtCust.Text <> "" Then
 
-            C = TxtCust.Text
+            NewName = TxtCust.Text
 
             ' Duplicates are checked against the names in LBCustomers, that is, as of its last
             ' reload, not against the database.
             For I = 0 To LBCustomers.Items.Count - 1
 
-                If C = CStr(LBCustomers.Items(I)) Then
+                If NewName = CStr(LBCustomers.Items(I)) Then
                     MessageBox.Show("This Customer Name is already in use. Please choose a different name.", "Used Name", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     TxtCust.Focus()
                     TxtCust.Text = ""
@@ -133,8 +133,8 @@ Public Class FrmNewCustProj2
         CboChooseCustomer.Text = "Select Customer Name"
 
         For I = 0 To MainForm.DataSet1.CustName.Count - 1
-            B = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
-            CboChooseCustomer.Items.Add(B)
+            ComboName = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
+            CboChooseCustomer.Items.Add(ComboName)
         Next I
 
         ' Raises TxtCust_Enter, which rebuilds LBCustomers with the new customer included.
@@ -1144,7 +1144,7 @@ Public Class FrmNewCustProj2
         TxtProj.Text = ""
         CboChooseCustomer.Text = "Select Customer Name"
         ' When an item was selected, setting SelectedIndex to -1 raises SelectedIndexChanged. That
-        ' runs FillByName again and rebuilds ListBox2.
+        ' runs FillByName again and rebuilds LBProjects.
         CboChooseCustomer.SelectedIndex = -1
         MessageBox.Show("New Project Added", "Add Project", MessageBoxButtons.OK)
 
@@ -1164,13 +1164,13 @@ Public Class FrmNewCustProj2
 
         LBCustomers.Items.Clear()
 
-        Dim A As String
+        Dim ListName As String
 
         Dim I As Integer
 
         For I = 0 To MainForm.DataSet1.CustName.Count - 1
-            A = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
-            LBCustomers.Items.Add(A)
+            ListName = CStr(MainForm.DataSet1.CustName.Rows(I)("CustomerName"))
+            LBCustomers.Items.Add(ListName)
         Next I
 
         ' The table is emptied once LBCustomers is built; the list box keeps its own copies of the
@@ -1193,16 +1193,16 @@ Public Class FrmNewCustProj2
 
             Dim CustName As String = CboChooseCustomer.Text
             MainForm.CustInfoTableAdapter.FillByName(MainForm.DataSet1.CustInfo, CustName)
-            Dim A As String
+            Dim JobName As String
             Dim I As Integer
-            ListBox2.Items.Clear()
+            LBProjects.Items.Clear()
 
             For I = 0 To MainForm.DataSet1.CustInfo.Count - 1
-                A = CStr(MainForm.DataSet1.CustInfo.Rows(I)("CustomerJob"))
-                ListBox2.Items.Add(A)
+                JobName = CStr(MainForm.DataSet1.CustInfo.Rows(I)("CustomerJob"))
+                LBProjects.Items.Add(JobName)
             Next I
 
-            ' ListBox2 keeps its own copies of the job names, so CustInfo can be emptied here.
+            ' LBProjects keeps its own copies of the job names, so CustInfo can be emptied here.
             MainForm.DataSet1.CustInfo.Clear()
             MainForm.Clear()
             ' From here on, pressing Enter on the form clicks Add Project.
@@ -1218,13 +1218,13 @@ Public Class FrmNewCustProj2
 
         Dim CustName As String = CboChooseCustomer.Text
         MainForm.CustInfoTableAdapter.FillByName(MainForm.DataSet1.CustInfo, CustName)
-        Dim A As String
+        Dim JobName As String
         Dim I As Integer
-        ListBox2.Items.Clear()
+        LBProjects.Items.Clear()
 
         For I = 0 To MainForm.DataSet1.CustInfo.Count - 1
-            A = CStr(MainForm.DataSet1.CustInfo.Rows(I)("CustomerJob"))
-            ListBox2.Items.Add(A)
+            JobName = CStr(MainForm.DataSet1.CustInfo.Rows(I)("CustomerJob"))
+            LBProjects.Items.Add(JobName)
         Next I
 
     End Sub

@@ -59,7 +59,7 @@ Public Class NewCustomerProjectTests
         CollectionAssert.AreEqual({"Smith", "Jones"}, Dialog.LBCustomers.Items)
         CollectionAssert.AreEqual({"Smith", "Jones"}, Dialog.CboChooseCustomer.Items)
         Dialog.CboChooseCustomer.SelectedItem = "Smith"
-        CollectionAssert.AreEqual({"Kitchen", "Bath"}, Dialog.ListBox2.Items)
+        CollectionAssert.AreEqual({"Kitchen", "Bath"}, Dialog.LBProjects.Items)
 
         Dialog.GetType().GetMethod("OnHelpButtonClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
             .Invoke(Dialog, {New ComponentModel.CancelEventArgs()})

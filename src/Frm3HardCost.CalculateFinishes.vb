@@ -146,7 +146,7 @@ Partial Public Class Frm3HardCost
             Rug = CType(TxtCarpeting.Text, Decimal)
         End If
         Dim VinylFloor As Decimal
-        Dim OakFloorREfin As Decimal
+        Dim OakFloorRefin As Decimal
         Dim OakFloorNew As Decimal
         Dim CeramicMat As Decimal
         Dim CeramicLab As Decimal
@@ -157,9 +157,9 @@ Partial Public Class Frm3HardCost
             VinylFloor = CType(TxtVinylFloor.Text, Decimal)
         End If
         If Not IsNumeric(TxtRefinishOakFloor.Text) Then
-            OakFloorREfin = 0
+            OakFloorRefin = 0
         Else
-            OakFloorREfin = CType(TxtRefinishOakFloor.Text, Decimal)
+            OakFloorRefin = CType(TxtRefinishOakFloor.Text, Decimal)
         End If
         If Not IsNumeric(TxtInstallNewOak.Text) Then
             OakFloorNew = 0
@@ -179,7 +179,7 @@ Partial Public Class Frm3HardCost
         End If
         ' For example, Carpeting 1200 and Ceramic labor 300.5 with the other four boxes blank give
         ' 1500.5, shown as $1,500.50 under en-US.
-        tFloorFinishes = Rug + VinylFloor + OakFloorREfin + OakFloorNew + CeramicMat + CeramicLab
+        tFloorFinishes = Rug + VinylFloor + OakFloorRefin + OakFloorNew + CeramicMat + CeramicLab
         TxtTotalFloorFinish.Text = Format(tFloorFinishes, "Currency")
     End Sub
     ''' <summary>
